@@ -291,8 +291,8 @@ Public Class ListGeter
         ' ticks start it again.
         TimerStart.Enabled = False
         On Error Resume Next
-        ' Prefectures and areas are fetched only when no saved hotel list can be loaded.
-        If Not LoadHotelListFile() Then
+        ' Prefectures and areas are fetched only when no saved hotel list or area list can be loaded.
+        If Not LoadHotelListFile() OrElse Not LoadAreaListFile() Then
             GetAreaData()
         End If
         GetHotelList()

@@ -9,7 +9,7 @@ Partial Module ModuleSystem
     Public dataMainForm As Form
     Public MainTitle As String
 
-    Public SystemDir As String
+    Public SystemDir As String = AppDomain.CurrentDomain.BaseDirectory
 
     Public TempFileName As String
     Public HotelListFile As String

@@ -163,6 +163,7 @@ Public Class DialogListSelect
         On Error GoTo 1
 
         '初期化
+        PrefListLen = 0
         AreaListLen = 0
         HotelListLen = 0
         MyHotelListLen = 0
@@ -195,7 +196,7 @@ Public Class DialogListSelect
 
             Do Until dumeySR.EndOfStream
                 dumeyText = dumeySR.ReadLine()
-                tmpListData = dumeyText.Split(",")
+                tmpListData = dumeyText.Split(vbTab)
                 ReDim Preserve AreaList(4, AreaListLen)
                 AreaList(0, AreaListLen) = tmpListData(0)  '区分
                 AreaList(1, AreaListLen) = tmpListData(1)  '都道府県
@@ -259,7 +260,7 @@ Public Class DialogListSelect
 
             For i = 0 To HotelListLine.Length - 1
                 dumeyText = HotelListLine(i)
-                tmpListData = dumeyText.Split(",")
+                tmpListData = dumeyText.Split(vbTab)
                 ReDim Preserve tmpListData(5)
 
                 HotelList(0, i) = tmpListData(0)  'No

@@ -10,7 +10,7 @@ Module mod_WebAccess
     ''' Only ever cleared in this module. WebWait returns True only after something else sets it to
     ''' True.
     ''' </summary>
-    Private WebCompletedFlg As Boolean
+    Public WebCompletedFlg As Boolean
 
     ''' <summary>
     ''' Polls every 100 ms for up to 1201 rounds (about 120 s), then pauses 200 ms more and returns
