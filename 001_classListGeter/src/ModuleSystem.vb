@@ -9,7 +9,7 @@ Partial Module ModuleSystem
     Public dataMainForm As Form
     Public MainTitle As String
 
-    Public SystemDir As String = AppDomain.CurrentDomain.BaseDirectory
+    Public SystemDir As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
 
     Public TempFileName As String
     Public HotelListFile As String

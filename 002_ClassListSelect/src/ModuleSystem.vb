@@ -31,7 +31,7 @@ Module ModuleSystem
     ''' The files lie in the program folder, beside the files ListGeter writes.
     ''' </summary>
     Public Sub SettingSystemDir()
-        Dim SystemDir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim SystemDir As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
 
         PrefFileName = SystemDir & "PrefName.csv"
         AreaFileName = SystemDir & "areaList.txt"

@@ -53,7 +53,7 @@ Module ModuleSystem
     ''' libraries. ApplicationDir has no trailing separator.
     ''' </summary>
     Public Sub SettingSystemDir()
-        ApplicationDir = IO.Path.GetDirectoryName(AppDomain.CurrentDomain.BaseDirectory)
+        ApplicationDir = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)
 
         RateCalDir = ApplicationDir & "\ratecal"
         TimeStampFile = ApplicationDir & "\TimeStamp.txt"
