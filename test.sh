@@ -4,7 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 bash setup.sh
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
-exec 3< <(Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp 2>/dev/null)
+exec 3< <(Xvfb -displayfd 1 -screen 0 1280x1024x24 -dpi 96 -nolisten tcp 2>/dev/null)
 xvfb=$!
 read -r display <&3
 trap 'kill $xvfb' EXIT

@@ -13,9 +13,13 @@ Module TestHelper
     Public ReadOnly ShiftJis As Encoding = Encoding.GetEncoding("Shift-JIS")
 
     ''' <summary>
-    ''' Removes the data files that an earlier test or run left in the program folder.
+    ''' Puts the settings back to their defaults and removes the data files that an earlier test or run
+    ''' left in the program folder.
     ''' </summary>
     Public Sub CleanProgramDir()
+        For Each setting As Configuration.SettingsProperty In RateCheckerR.My.Settings.Properties
+            RateCheckerR.My.Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
+        Next
         For Each name As String In Directory.GetFiles(ProgramDir)
             Select Case Path.GetExtension(name).ToLower()
                 Case ".txt", ".html", ".rtp"
@@ -73,6 +77,17 @@ Module TestHelper
             End Sub
         watch.Start()
         Return watch
+    End Function
+
+    ''' <summary>
+    ''' Starts the main window as a later start does and waits until it shows the rates.
+    ''' </summary>
+    Public Function StartMain() As FormMain
+        RateCheckerR.My.Settings.FirstTime = True
+        Dim main As New FormMain
+        main.Show()
+        Assert.True(WaitFor(Function() main.Visible AndAlso Not main.TimerStart.Enabled))
+        Return main
     End Function
 
     ''' <summary>

@@ -17,7 +17,7 @@ Partial Public Class FormMain
 
 #Region "クラス定数、変数定義"
     '起動フラグ
-    Private StartDispMode As Boolean
+    Private StartDispMode As Boolean = True
 
     ''' <summary>
     ''' Nothing until assigned.

@@ -1,0 +1,54 @@
+Imports System.IO
+Imports RateCheckerR
+
+Public Class StartTests
+
+    Public Sub New()
+        CleanProgramDir()
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartSavesTheFlagOffersTheMissingModuleAndCloses()
+        Dim offered As Boolean = False
+        WhenShown(Of DialogToolDownload)(Sub(dialog)
+                                             offered = True
+                                             dialog.Cancel_Button.PerformClick()
+                                         End Sub)
+        Dim main As New FormMain
+        main.Show()
+
+        Assert.True(WaitFor(Function() main.IsDisposed))
+        Assert.True(offered)
+        Assert.True(RateCheckerR.My.Settings.FirstTime)
+        Assert.Contains("GetMonthCount=3", ReadLines("ModuleSetting.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub LaterStartShowsThisMonthTheFavouritesAndThePrefectures()
+        WriteFile("MyHotelList.csv", "101,札幌ホテル,北海道,札幌,hokkaido/sapporo,", "102,函館ホテル,北海道,函館,hokkaido/hakodate,")
+        Dim main As FormMain = StartMain()
+
+        Assert.Equal(Format(Now, "yyyy/MM"), main.lblMonth.Text)
+        Assert.Equal({"-", "101    札幌ホテル", "102    函館ホテル"}, main.cmbHotelName.Items.Cast(Of String)())
+        Assert.Equal(47, main.cmbPref.Items.Count)
+        Assert.Equal("北海道", main.cmbPref.Items(0))
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GroupOfANameIsTheSavedOneAndEmptyWhenUnassigned()
+        WriteFile("PlanGrpList.txt", "朝食付きプラン|朝食", "素泊まりプラン|未振分け", "禁煙ルーム限定|※非表示")
+        WriteFile("RoomGrpList.txt", "和室10畳|和室")
+        ModuleSystem.SettingSystemDir()
+        ModuleSystem.LoadPlanGrpList()
+        ModuleSystem.LoadRoomGrpList()
+
+        Assert.Equal("朝食", ModuleSystem.ConvPlanGrp("朝食付きプラン"))
+        Assert.Equal("", ModuleSystem.ConvPlanGrp("素泊まりプラン"))
+        Assert.Equal("※非表示", ModuleSystem.ConvPlanGrp("禁煙ルーム限定"))
+        Assert.Equal("", ModuleSystem.ConvPlanGrp("夕食付きプラン"))
+        Assert.Equal("和室", ModuleSystem.ConvRoomGrp("和室10畳"))
+        Assert.Equal("", ModuleSystem.ConvRoomGrp("朝食付きプラン"))
+    End Sub
+
+End Class
