@@ -9,7 +9,7 @@ xvfb=$!
 read -r display <&3
 trap 'kill $xvfb' EXIT
 set +e
-DISPLAY=":$display" LANG=ja_JP.SJIS MONO_IOMAP=all mono "$runner" tests/bin/Debug/net48/RateCheckerR.Tests.dll -noshadow -parallel none | tee /tmp/xunit.$$.log
+DISPLAY=":$display" LANG=ja_JP.SJIS MONO_IOMAP=all timeout 1800 mono "$runner" tests/bin/Debug/net48/RateCheckerR.Tests.dll -noshadow -parallel none | tee /tmp/xunit.$$.log
 status=${PIPESTATUS[0]}
 set -e
 grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' /tmp/xunit.$$.log | awk -F'[:,] *' '{print "xunit: " $2-$6-$4 " passed, " $6+$4 " failed"}'

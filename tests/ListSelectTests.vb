@@ -60,6 +60,7 @@ Public Class ListSelectTests
 
         WhenShown(Of classListGeter.ListGeter)(Sub(geter)
                                                    handed = geter.GetPrefList
+                                                   geter.TimerStart.Enabled = False
                                                    geter.Close()
                                                End Sub)
         dialog.OK_Button.PerformClick()

@@ -424,7 +424,7 @@ errsub:
             sr.Close()
         End If
 
-        If Dir(RoomGrpListFile) <> "" Then
+        If Dir(RoomGrpNameFile) <> "" Then
             sr = New IO.StreamReader(RoomGrpNameFile, System.Text.Encoding.Default)
             Do Until sr.EndOfStream = True
                 ln = sr.ReadLine()

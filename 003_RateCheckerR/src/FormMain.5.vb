@@ -452,9 +452,11 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' Only radRateRoom is handled, but choosing radRatePsn unchecks it and so fires this too. The
-    ''' mode is saved at once, not only when PutProgramSetting runs.
+    ''' mode is saved at once, not only when PutProgramSetting runs; during start-up the designer's
+    ''' and SetProgramSetting's checks leave the saved mode as it is.
     ''' </summary>
     Private Sub RadRateRoom_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radRateRoom.CheckedChanged
+        If StartDispMode = True Then Exit Sub
         If radRatePsn.Checked = True Then
             My.Settings.DispMode = 0
         Else

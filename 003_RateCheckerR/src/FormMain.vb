@@ -24,10 +24,11 @@ Partial Public Class FormMain
     ''' </summary>
     Private appPath As String
     ''' <summary>
-    ''' These arrays are declared without bounds. They stay Nothing until ReDim or assignment, and
-    ''' indexing them before that throws NullReferenceException.
+    ''' WeekStr holds the weekday marks indexed by Weekday() (1 = 日 ... 7 = 土). The other arrays are
+    ''' declared without bounds. They stay Nothing until ReDim or assignment, and indexing them
+    ''' before that throws NullReferenceException.
     ''' </summary>
-    Private WeekStr() As String
+    Private WeekStr() As String = {"", "(日)", "(月)", "(火)", "(水)", "(木)", "(金)", "(土)"}
     Private MinRate() As String
     Private MaxRate() As String
 #End Region

@@ -509,7 +509,7 @@ PAR_END:
 		End If
 		If chkArea.Checked = True And cmbArea.Text <> "全て" Then
 			For cntArea = 0 To HotelListLen - 1
-				If InStr(HotelList(3, cntArea), cmbArea.Text) <> 0 Then
+				If InStr(HotelList(3, cntArea), cmbArea.Text) = 0 Then
 					tmpNoDispArea = tmpNoDispArea & "," & HotelList(0, cntArea) & ","
 				End If
 			Next 
