@@ -14,10 +14,15 @@ Public Class StartTests
                                              offered = True
                                              dialog.Cancel_Button.PerformClick()
                                          End Sub)
+        Dim moduleFile As String = Path.Combine(ProgramDir, "RateModule.exe")
+        File.Move(moduleFile, moduleFile & ".bak")
         Dim main As New FormMain
-        main.Show()
-
-        Assert.True(WaitFor(Function() main.IsDisposed))
+        Try
+            main.Show()
+            Assert.True(WaitFor(Function() main.IsDisposed))
+        Finally
+            File.Move(moduleFile & ".bak", moduleFile)
+        End Try
         Assert.True(offered)
         Assert.True(RateCheckerR.My.Settings.FirstTime)
         Assert.Contains("GetMonthCount=3", ReadLines("ModuleSetting.txt"))

@@ -61,23 +61,30 @@ Module TestHelper
 
     ''' <summary>
     ''' Hands the first shown form of type T to the action, from a timer, so that it also runs while
-    ''' a modal dialog holds the thread.
+    ''' a modal dialog holds the thread. An exception closes the form and is kept in Failure.
     ''' </summary>
-    Public Function WhenShown(Of T As Form)(ByVal action As Action(Of T)) As Timer
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
         Dim watch As New Timer With {.Interval = 50}
+        Failure = Nothing
         AddHandler watch.Tick,
             Sub()
                 For Each shown As Form In Application.OpenForms
                     If TypeOf shown Is T AndAlso shown.Visible Then
                         watch.Stop()
-                        action(DirectCast(shown, T))
+                        Try
+                            action(DirectCast(shown, T))
+                        Catch ex As Exception
+                            Failure = ex
+                            shown.Close()
+                        End Try
                         Exit For
                     End If
                 Next
             End Sub
         watch.Start()
-        Return watch
-    End Function
+    End Sub
+
+    Public Failure As Exception
 
     ''' <summary>
     ''' Starts the main window as a later start does and waits until it shows the rates.
