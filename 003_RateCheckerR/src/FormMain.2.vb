@@ -509,6 +509,8 @@ ErrHandle:  '例外処理
             ' The helper is started only when CheckModule returns False.
             System.Diagnostics.Process.Start(ModuleSystem.TargetAppFile, "")
         End If
+        ' The status follows the module until getTimeStamp finds its new time stamp.
+        TimerDownload.Enabled = True
 
     End Sub
     Private Sub RateDateGet()

@@ -140,8 +140,9 @@ Partial Public Class FormMain
 			FileName = Dir(ApplicationDir & "\Par\M*rtp", FileAttribute.Normal)
 			
 			If FileName = "" Then
-				' This is reached only when the Par folder exists but holds no M*rtp files.
-				' Otherwise the progress text is returned and TimerDownload stays enabled.
+				' Without M*rtp files, as without the Par folder, nothing is being fetched and the
+				' last update time is returned. Otherwise the progress text is returned and
+				' TimerDownload stays enabled.
 				GoTo PAR_END
 			End If
 			
@@ -264,6 +265,8 @@ Partial Public Class FormMain
 				lblPrg.Text = ""
 				FileName = Dir
 			Loop 
+		Else
+			GoTo PAR_END
 		End If
 		pnlProgress.Visible = True
 		

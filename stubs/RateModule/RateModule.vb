@@ -1,7 +1,6 @@
 ' Stand-in for the background rate module, the TargetAppFile that RateCheckerR starts from its
 ' program folder. It collects no rates: started, it takes the start-monitor file away, writes the
-' time stamp file with the current date and time, and ends. It makes the Par folder, where the
-' module keeps its progress files, so that the status label reads the time stamp.
+' time stamp file with the current date and time, and ends.
 Module RateModule
 
     Sub Main()
@@ -10,7 +9,6 @@ Module RateModule
         ' into the system's separator.
         Dim ProgramDir As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\"c, IO.Path.DirectorySeparatorChar))
 
-        IO.Directory.CreateDirectory(IO.Path.Combine(ProgramDir, "Par"))
         IO.File.Delete(IO.Path.Combine(ProgramDir, "StartMoniter.txt"))
         IO.File.WriteAllText(IO.Path.Combine(ProgramDir, "TimeStamp.txt"), Format(Now, "yyyy/MM/dd HH:mm:ss") & vbCrLf,
                              System.Text.Encoding.GetEncoding("Shift-JIS"))
