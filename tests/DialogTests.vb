@@ -1,6 +1,3 @@
-Imports System.IO
-Imports RateCheckerR
-
 Public Class DialogTests
 
     Public Sub New()

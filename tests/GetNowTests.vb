@@ -1,6 +1,3 @@
-Imports System.IO
-Imports RateCheckerR
-
 Public Class GetNowTests
 
     Public Sub New()

@@ -1,7 +1,3 @@
-Imports System.IO
-Imports ClassListSelect
-Imports RateCheckerR
-
 ''' <summary>
 ''' ListGeter downloads from the stand-in of the travel site that test.sh starts and names in
 ''' http_proxy.

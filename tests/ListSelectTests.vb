@@ -1,5 +1,3 @@
-Imports ClassListSelect
-
 Public Class ListSelectTests
 
     Public Sub New()
@@ -44,6 +42,7 @@ Public Class ListSelectTests
         Assert.Equal({"101", "札幌ホテル", "北海道", "札幌", "hokkaido/sapporo"}, ReadLines("MyHotelList.csv").Single().Split(","c).Take(5))
 
         Dim again As DialogListSelect = OpenListSelect("北海道", "全て")
+        Assert.Equal(47, again.cmbPref.Items.Count)
         Assert.Equal({"札幌ホテル"}, VisibleRows(again.grdSelectHotelList, 1))
         Assert.Equal({"函館ホテル"}, VisibleRows(again.grdHotelList, 1))
         again.Close()

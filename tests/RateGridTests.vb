@@ -1,6 +1,3 @@
-Imports System.IO
-Imports RateCheckerR
-
 Public Class RateGridTests
 
     Private Shared ReadOnly ThisMonth As String = Format(Now, "yyyyMM")
@@ -141,7 +138,7 @@ Public Class RateGridTests
         main.chkDispMeal.Checked = True
         main.CmbMeal.Text = "朝食"
         main.radRate.Checked = True
-        main.radRateRoom.Checked = True
+        main.radRatePsn.Checked = True
         main.RadDispPlan.Checked = True
         main.SetBounds(40, 30, 900, 500)
         main.Close()
@@ -152,7 +149,7 @@ Public Class RateGridTests
         Assert.True(again.chkDispMeal.Checked)
         Assert.Equal("朝食", again.CmbMeal.Text)
         Assert.True(again.radRate.Checked)
-        Assert.True(again.radRateRoom.Checked)
+        Assert.True(again.radRatePsn.Checked)
         Assert.True(again.RadDispPlan.Checked)
         Assert.False(again.colPlangrp.Visible)
         Assert.Equal(New Drawing.Rectangle(40, 30, 900, 500), again.Bounds)

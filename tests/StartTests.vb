@@ -1,6 +1,3 @@
-Imports System.IO
-Imports RateCheckerR
-
 Public Class StartTests
 
     Public Sub New()
@@ -44,16 +41,16 @@ Public Class StartTests
     Public Sub GroupOfANameIsTheSavedOneAndEmptyWhenUnassigned()
         WriteFile("PlanGrpList.txt", "朝食付きプラン|朝食", "素泊まりプラン|未振分け", "禁煙ルーム限定|※非表示")
         WriteFile("RoomGrpList.txt", "和室10畳|和室")
-        ModuleSystem.SettingSystemDir()
-        ModuleSystem.LoadPlanGrpList()
-        ModuleSystem.LoadRoomGrpList()
+        RateCheckerR.ModuleSystem.SettingSystemDir()
+        RateCheckerR.ModuleSystem.LoadPlanGrpList()
+        RateCheckerR.ModuleSystem.LoadRoomGrpList()
 
-        Assert.Equal("朝食", ModuleSystem.ConvPlanGrp("朝食付きプラン"))
-        Assert.Equal("", ModuleSystem.ConvPlanGrp("素泊まりプラン"))
-        Assert.Equal("※非表示", ModuleSystem.ConvPlanGrp("禁煙ルーム限定"))
-        Assert.Equal("", ModuleSystem.ConvPlanGrp("夕食付きプラン"))
-        Assert.Equal("和室", ModuleSystem.ConvRoomGrp("和室10畳"))
-        Assert.Equal("", ModuleSystem.ConvRoomGrp("朝食付きプラン"))
+        Assert.Equal("朝食", RateCheckerR.ModuleSystem.ConvPlanGrp("朝食付きプラン"))
+        Assert.Equal("", RateCheckerR.ModuleSystem.ConvPlanGrp("素泊まりプラン"))
+        Assert.Equal("※非表示", RateCheckerR.ModuleSystem.ConvPlanGrp("禁煙ルーム限定"))
+        Assert.Equal("", RateCheckerR.ModuleSystem.ConvPlanGrp("夕食付きプラン"))
+        Assert.Equal("和室", RateCheckerR.ModuleSystem.ConvRoomGrp("和室10畳"))
+        Assert.Equal("", RateCheckerR.ModuleSystem.ConvRoomGrp("朝食付きプラン"))
     End Sub
 
 End Class

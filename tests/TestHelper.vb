@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Text
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
