@@ -115,9 +115,7 @@ Public Class RateGridTests
         main.lblMonth.Text = "2026/12"
         main.btnScan.PerformClick()
 
-        main.grdRate.CurrentCell = main.grdRate(10, 0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(main.grdRate, {New DataGridViewCellEventArgs(10, 0)})
+        DoubleClick(main, 10)
 
         Assert.True(main.GroupRateBox.Visible)
         Assert.Equal("2026/12/01(火)", main.lblRateDate.Text)
@@ -128,6 +126,26 @@ Public Class RateGridTests
         main.Button2.PerformClick()
         Assert.False(main.GroupRateBox.Visible)
         main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnTheFacilityGoesToItsPageInsteadOfTheDetail()
+        WriteSapporo("202612", "2室|10,000|2026/12/01#2室|12,000|2026/11/30")
+        Dim main As FormMain = StartMain()
+        main.lblMonth.Text = "2026/12"
+        main.btnScan.PerformClick()
+        DoubleClick(main, 10)
+        Assert.True(main.GroupRateBox.Visible)
+
+        DoubleClick(main, 0)
+        Assert.False(main.GroupRateBox.Visible)
+        main.Close()
+    End Sub
+
+    Private Shared Sub DoubleClick(ByVal main As FormMain, ByVal column As Integer)
+        main.grdRate.CurrentCell = main.grdRate(column, 0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(main.grdRate, {New DataGridViewCellEventArgs(column, 0)})
     End Sub
 
     <Fact>
