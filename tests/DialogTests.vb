@@ -12,12 +12,13 @@ Public Class DialogTests
         RateCheckerR.My.Settings.GetTime = "09_00,18_30"
         RateCheckerR.My.Settings.GetMonthCount = 5
         RateCheckerR.My.Settings.NoPlanGrpDisp = True
+        RateCheckerR.My.Settings.NoRoomNoDisp = True
         Dim main As FormMain = StartMain()
         Dim shown() As String = Nothing
 
         WhenShown(Of DialogSetting)(Sub(dialog)
                                         shown = {dialog.cmbTime1.Text, dialog.cmbTime2.Text, dialog.cmbTime3.Text, CStr(dialog.numMonth.Value),
-                                                 CStr(dialog.chkNoPlanGrpDisp.Checked), CStr(dialog.chkBackGround.Enabled)}
+                                                 CStr(dialog.chkNoPlanGrpDisp.Checked), CStr(dialog.chkNoRoomNoDisp.Checked), CStr(dialog.chkBackGround.Enabled)}
                                         dialog.cmbTime1.Text = " -"
                                         dialog.cmbTime3.Text = " 23:30"
                                         dialog.numThreadCount.Value = 3
@@ -27,10 +28,11 @@ Public Class DialogTests
         main.btnSetting.PerformClick()
 
         Assert.Null(Failure)
-        Assert.Equal({" 09:00", " 18:30", " -", "5", "True", "True"}, shown)
+        Assert.Equal({" 09:00", " 18:30", " -", "5", "True", "True", "True"}, shown)
         Assert.Equal("18_30,23_30", RateCheckerR.My.Settings.GetTime)
         Assert.Equal(3, RateCheckerR.My.Settings.ThreadCount)
         Assert.Contains("GetTime=18_30,23_30", ReadLines("ModuleSetting.txt"))
+        Assert.Contains("NoRoomNoDisp=True", ReadLines("ModuleSetting.txt"))
         Assert.True(File.Exists(Path.Combine(startUp, "RateModule.exe")))
         Assert.True(WaitFor(Function() File.Exists(Path.Combine(ProgramDir, "TimeStamp.txt"))))
 
@@ -54,7 +56,7 @@ Public Class DialogTests
         WriteFile(Path.Combine("ratecal", Format(Now, "yyyyMM"), "北海道", "c101_p1_r1_Ps-_2_mDN_.txt"),
                   "101:札幌ホテル", "p1:夕食付きプラン", "r1:和室", "psn:2", """未振分け"",""未振分け""", "2室|12,000|2026/12/01")
         WriteFile("PlanGrpName.txt", "朝食", "素泊")
-        WriteFile("PlanGrpList.txt", "朝食付きプラン|朝食", "旧プラン|消えたグループ")
+        WriteFile("PlanGrpList.txt", "朝食付きプラン|朝食", "旧プラン|素")
         WriteFile("tPlan.txt", "朝食付きプラン", "夕食付きプラン", "夕食バイキング")
         RateCheckerR.My.Settings.SelectedPref = "北海道"
         Dim main As FormMain = StartMain()

@@ -109,6 +109,24 @@ Public Class RateGridTests
     End Sub
 
     <Fact>
+    Public Sub MaxViewDetailNamesThePlanAndRoomOfTheClickedDay()
+        Dim days() As String = Enumerable.Range(1, 31).Select(Function(day) $"2室|12,000|2026/12/01$x|p{day}:最高プラン{day}日|r{day}:部屋{day}号").ToArray()
+        WriteRate("txrcal", "202612", "c101_Rm-_和室.txm", "101:札幌ホテル", "p1:朝食付きプラン", "r1:和室", 2, days)
+        Dim main As FormMain = StartMain()
+        main.lblMonth.Text = "2026/12"
+        main.btnMaxDisp.PerformClick()
+        main.radRoomMax.PerformClick()
+        Dim shown As New List(Of String)
+
+        For Each column As Integer In {10, 11, 40}
+            DoubleClick(main, column)
+            shown.Add(main.LinkPlanName.Text & " " & main.LinkRoomName.Text)
+        Next
+        Assert.Equal({"最高プラン1日 部屋1号", "最高プラン2日 部屋2号", "最高プラン31日 部屋31号"}, shown)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickOnADayShowsItsRateHistory()
         WriteSapporo("202612", "2室|10,000|2026/12/01#2室|12,000|2026/11/30#2室|11,000|2026/11/28")
         Dim main As FormMain = StartMain()

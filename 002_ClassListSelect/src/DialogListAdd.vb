@@ -80,7 +80,7 @@ Public Class DialogListAdd
         End If
     End Sub
 
-    Private Sub chkPref15_Clicked(sender As Object, e As EventArgs) Handles chkPref23.Click, chkPref22.Click, chkPref20.Click, chkPref19.Click, chkPref18.Click, chkPref17.Click, chkPref16.Click, chkPref15.Click
+    Private Sub chkPref15_Clicked(sender As Object, e As EventArgs) Handles chkPref23.Click, chkPref22.Click, chkPref21.Click, chkPref20.Click, chkPref19.Click, chkPref18.Click, chkPref17.Click, chkPref16.Click, chkPref15.Click
         chkArea3.Checked = False
     End Sub
     'チェックを見てポインタを処理

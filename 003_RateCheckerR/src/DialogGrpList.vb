@@ -97,7 +97,7 @@ Public Class DialogGrpList
                     GrpNameNext(1) = "未振分け"
                 End If
                 ' A group that is no longer in the name file puts its keywords back under 未振分け.
-                If InStr(ExsitsGrpName, GrpNameNext(1), vbTextCompare) = 0 Then
+                If InStr(ExsitsGrpName, "/" & GrpNameNext(1) & "/", vbTextCompare) = 0 Then
                     GrpNameNext(1) = "未振分け"
                 End If
                 ReDim Preserve GrpList(1, GrpListLen)

@@ -158,6 +158,7 @@ Public Class DialogSetting
         chkNoPlanGrpDisp.Checked = My.Settings.NoPlanGrpDisp    'プラングループなしの表示をしない
         chkNoRoomGrpDisp.Checked = My.Settings.NoRoomGrpDisp    'ルームグループなしの表示をしない
         chkNoDataDisp.Checked = My.Settings.NoDataDisp    '料金・残室ゼロの表示をしない
+        chkNoRoomNoDisp.Checked = My.Settings.NoRoomNoDisp '残室ゼロのデータを表示しない（料金取得設定のみデータあり）
         chkFllBookDispGray.Checked = My.Settings.FllBookDispGray '残室ゼロのデータは料金を問わず表示する
         chkNoGrpCheck.Checked = My.Settings.NoGrpCheck
         chkAllowLongStay.Checked = My.Settings.AllowLongStay

@@ -59,6 +59,7 @@ Partial Class FormMain
     Friend WithEvents p17 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents p18 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents p19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents p20 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents p21 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents p22 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents p23 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -137,6 +137,7 @@ Partial Class FormMain
         Me.p17 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.p18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.p19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.p20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.p21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.p22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.p23 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -364,7 +365,7 @@ Partial Class FormMain
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.grdRate.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.grdRate.ColumnHeadersHeight = 25
-        Me.grdRate.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colHotelName, Me.colPlangrp, Me.colPlanName, Me.colRoomGrp, Me.colRoomName, Me.colPsn, Me.Column1, Me.colHotelCd, Me.colPlanCd, Me.colRoomCd, Me.colDay1, Me.colDay2, Me.colDay3, Me.colDay4, Me.colDay5, Me.colDay6, Me.colDay7, Me.colDay8, Me.colDay9, Me.colDay10, Me.colDay11, Me.colDay12, Me.colDay13, Me.colDay14, Me.colDay15, Me.colDay16, Me.colDay17, Me.colDay18, Me.colDay19, Me.colDay20, Me.colDay21, Me.colDay22, Me.colDay23, Me.colDay24, Me.colDay25, Me.colDay26, Me.colDay27, Me.colDay28, Me.colDay29, Me.colDay30, Me.colDay31, Me.p01, Me.p02, Me.p03, Me.p04, Me.p05, Me.p06, Me.p07, Me.p08, Me.p09, Me.p10, Me.p11, Me.p12, Me.p13, Me.p14, Me.p15, Me.p16, Me.p17, Me.p18, Me.p19, Me.p21, Me.p22, Me.p23, Me.p24, Me.p25, Me.p26, Me.p27, Me.p28, Me.p29, Me.p30, Me.p31})
+        Me.grdRate.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colHotelName, Me.colPlangrp, Me.colPlanName, Me.colRoomGrp, Me.colRoomName, Me.colPsn, Me.Column1, Me.colHotelCd, Me.colPlanCd, Me.colRoomCd, Me.colDay1, Me.colDay2, Me.colDay3, Me.colDay4, Me.colDay5, Me.colDay6, Me.colDay7, Me.colDay8, Me.colDay9, Me.colDay10, Me.colDay11, Me.colDay12, Me.colDay13, Me.colDay14, Me.colDay15, Me.colDay16, Me.colDay17, Me.colDay18, Me.colDay19, Me.colDay20, Me.colDay21, Me.colDay22, Me.colDay23, Me.colDay24, Me.colDay25, Me.colDay26, Me.colDay27, Me.colDay28, Me.colDay29, Me.colDay30, Me.colDay31, Me.p01, Me.p02, Me.p03, Me.p04, Me.p05, Me.p06, Me.p07, Me.p08, Me.p09, Me.p10, Me.p11, Me.p12, Me.p13, Me.p14, Me.p15, Me.p16, Me.p17, Me.p18, Me.p19, Me.p20, Me.p21, Me.p22, Me.p23, Me.p24, Me.p25, Me.p26, Me.p27, Me.p28, Me.p29, Me.p30, Me.p31})
         Me.grdRate.EnableHeadersVisualStyles = False
         Me.grdRate.Location = New System.Drawing.Point(3, 100)
         Me.grdRate.Name = "grdRate"
@@ -894,6 +895,13 @@ Partial Class FormMain
         Me.p19.Name = "p19"
         Me.p19.ReadOnly = True
         Me.p19.Visible = False
+        '
+        'p20
+        '
+        Me.p20.HeaderText = "p20"
+        Me.p20.Name = "p20"
+        Me.p20.ReadOnly = True
+        Me.p20.Visible = False
         '
         'p21
         '

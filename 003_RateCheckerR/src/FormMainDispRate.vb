@@ -423,7 +423,7 @@ PAR_END:
 		For cntRow = 0 To hlLen - 1
 			For cntZ = 0 To 40
 				' A cell may hold "rate$extra". The part before "$" goes to column cntZ and the
-				' part after goes to column cntZ+30. A cell without "$" leaves the second part
+				' part after goes to column cntZ+31. A cell without "$" leaves the second part
 				' empty.
 				If InStr(hlArry(cntZ, cntRow), "$") <> 0 Then
 					RateData(cntZ) = Mid(hlArry(cntZ, cntRow), 1, InStr(hlArry(cntZ, cntRow), "$") - 1)
@@ -462,7 +462,7 @@ PAR_END:
 			
 			For cntZ = 10 To 40
 				grdRate.Item(cntZ, cntRow).Value = RateData(cntZ)
-				grdRate.Item(cntZ + 30, cntRow).Value = RateDataH(cntZ)
+				grdRate.Item(cntZ + 31, cntRow).Value = RateDataH(cntZ)
 				grdRate.Item(cntZ, cntRow).Style.BackColor = RowColorArry(cntZ, cntRow)
 			Next 
 			
