@@ -93,7 +93,7 @@ Public Class DialogTests
     Public Sub GroupNamesAreAddedMovedDeletedCleanedAndShownAsTabs()
         WriteFile("RoomGrpName.txt", "和室", "洋室")
         Dim main As FormMain = StartMain()
-        Dim tabs() As String = Nothing
+        Dim tabs() As String = Nothing, last() As String = Nothing
 
         WhenShown(Of DialogGrpSetting)(Sub(dialog)
                                            dialog.grdGrp.Rows.Add("", "和/洋:室")
@@ -101,6 +101,9 @@ Public Class DialogTests
                                            dialog.btnUp.PerformClick()
                                            dialog.grdGrp.CurrentCell = dialog.grdGrp(1, 2)
                                            dialog.btnDelete.PerformClick()
+                                           dialog.grdGrp.CurrentCell = dialog.grdGrp(1, 1)
+                                           dialog.btnDown.PerformClick()
+                                           last = VisibleRows(dialog.grdGrp, 1)
                                            dialog.OK_Button.PerformClick()
                                        End Sub)
         WhenShown(Of DialogGrpList)(Sub(dialog)
@@ -111,6 +114,7 @@ Public Class DialogTests
         main.btnRoomGrpSetting.PerformClick()
 
         Assert.Null(Failure)
+        Assert.Equal({"和室", "和/洋:室"}, last)
         Assert.Equal({"和室", "和／洋：室"}, ReadLines("RoomGrpName.txt"))
         Assert.Equal({"未振分け", "和室", "和／洋：室", "※非表示"}, tabs)
         main.Close()

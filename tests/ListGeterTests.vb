@@ -37,6 +37,24 @@ Public Class ListGeterTests
     End Sub
 
     <Fact>
+    Public Sub AFailedDownloadOfTheAreasKeepsTheSavedLists()
+        UpdateList(".北海道.")
+        Dim prefectures() As String = ReadLines("PrefList.txt"), areas() As String = ReadLines("areaList.txt")
+        File.Delete(Path.Combine(ProgramDir, "hotelList.txt"))
+        classListGeter.ModuleSystem.AreaListLen = 0
+        classListGeter.ModuleSystem.HotelListLen = 0
+        Dim top As String = classListGeter.ModuleSystem.AreaTopURL
+        classListGeter.ModuleSystem.AreaTopURL = top & "/gone"
+        Try
+            UpdateList(".北海道.")
+        Finally
+            classListGeter.ModuleSystem.AreaTopURL = top
+        End Try
+        Assert.Equal(prefectures, ReadLines("PrefList.txt"))
+        Assert.Equal(areas, ReadLines("areaList.txt"))
+    End Sub
+
+    <Fact>
     Public Sub FavouritesChosenFromTheUpdatedListShowInTheMainWindow()
         UpdateList(".北海道.")
         WriteFile("MyHotelList.csv", "101,札幌グランドホテル,北海道,札幌,hokkaido/sapporo,")

@@ -49,6 +49,34 @@ Public Class ListSelectTests
     End Sub
 
     <Fact>
+    Public Sub OkKeepsTheIdOfEachFavouriteWithItsFacility()
+        WriteLists()
+        WriteFile("MyHotelList.csv", "101,札幌ホテル,北海道,札幌,hokkaido/sapporo,A", "102,函館ホテル,北海道,函館,hokkaido/hakodate,B")
+        Dim dialog As DialogListSelect = OpenListSelect("北海道", "全て")
+        dialog.grdSelectHotelList.CurrentCell = dialog.grdSelectHotelList(1, 0)
+        dialog.Button3.PerformClick()
+        dialog.OK_Button.PerformClick()
+        Assert.Equal({"102,函館ホテル,北海道,函館,hokkaido/hakodate,B"}, ReadLines("MyHotelList.csv"))
+    End Sub
+
+    <Fact>
+    Public Sub FavouritesStayWhenTheAreaFileIsMissingOrEndsInAShortLine()
+        Dim favourite As String = "101,札幌ホテル,北海道,札幌,hokkaido/sapporo,"
+        WriteFile("MyHotelList.csv", favourite)
+        Dim dialog As DialogListSelect = OpenListSelect("北海道", "")
+        Assert.Equal({"札幌ホテル"}, VisibleRows(dialog.grdSelectHotelList, 1))
+        dialog.OK_Button.PerformClick()
+        Assert.Equal({favourite}, ReadLines("MyHotelList.csv"))
+
+        WriteLists()
+        File.AppendAllText(Path.Combine(ProgramDir, "areaList.txt"), "6" & vbTab & "青森県" & vbCrLf, ShiftJis)
+        Dim again As DialogListSelect = OpenListSelect("北海道", "全て")
+        Assert.Equal({"札幌ホテル"}, VisibleRows(again.grdSelectHotelList, 1))
+        Assert.Equal({"函館ホテル"}, VisibleRows(again.grdHotelList, 1))
+        again.Close()
+    End Sub
+
+    <Fact>
     Public Sub TicksBuildThePrefecturesHandedToListGeter()
         Dim dialog As New DialogListAdd
         Dim handed As String = Nothing

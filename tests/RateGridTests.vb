@@ -217,6 +217,44 @@ Public Class RateGridTests
         main.Close()
     End Sub
 
+    ''' <summary>
+    ''' Whether the background module could open the rate file to rewrite it, as it can only when no
+    ''' one else holds it open.
+    ''' </summary>
+    Private Shared Function Released(ByVal folder As String, ByVal name As String) As Boolean
+        Try
+            File.Open(Path.Combine(ProgramDir, folder, ThisMonth, "北海道", name), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+            Return True
+        Catch ex As IOException
+            Return False
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub AFileInUseIsPassedOverAndFilesThatTheFiltersSkipAreClosed()
+        WriteSapporo(ThisMonth, "2室|12,000|2026/12/01")
+        WriteHakodate(ThisMonth, "4室|6,000|2026/12/01")
+        WriteRate("txrcal", ThisMonth, "c101_Rm-_和室.txm", "101:札幌ホテル", "p9:会員プラン", "r1:和室", 2, "2室|12,000|2026/12/01$x")
+        Using held As FileStream = File.Open(Path.Combine(ProgramDir, "ratecal", ThisMonth, "北海道", "c101_p1_r1_Ps-_2_mBF_.txt"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Dim first As FormMain = StartMain()
+            Assert.Equal({"函館ホテル"}, VisibleRows(first.grdRate, 0))
+            first.Close()
+        End Using
+
+        WriteFile("PlanGrpList.txt", "朝食付きプラン|※非表示")
+        RateCheckerR.My.Settings.NoPlanGrpDisp = True
+        Dim main As FormMain = StartMain()
+        Assert.Empty(VisibleRows(main.grdRate, 0))
+        Assert.True(Released("ratecal", "c101_p1_r1_Ps-_2_mBF_.txt"))
+        Assert.True(Released("ratecal", "c102_p2_r2_Ps-_1_mRC_.txt"))
+
+        main.btnMaxDisp.PerformClick()
+        main.radRoomMax.PerformClick()
+        Assert.Empty(VisibleRows(main.grdRate, 0))
+        Assert.True(Released("txrcal", "c101_Rm-_和室.txm"))
+        main.Close()
+    End Sub
+
     <Fact>
     Public Sub SmokingFilterKeepsOnlyTheRoomsMarkedSo()
         WriteSapporo(ThisMonth, "2室|12,000|2026/12/01")

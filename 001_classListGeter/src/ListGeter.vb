@@ -78,6 +78,8 @@ Public Class ListGeter
 
 
         tmpstr = DownloadToText(AreaTopURL)
+        ' A failed download leaves the saved lists as they are.
+        If tmpstr = "" Then Exit Sub
         ' Each cut starts from the previous one, so the markers must appear in this order. A
         ' missing marker makes Mid raise, and On Error Resume Next skips the assignment, leaving
         ' the text uncut.
@@ -115,6 +117,7 @@ Public Class ListGeter
         For i = 0 To AreaListLen - 1
 
             tmpstr = DownloadToText("http://travel.rakuten.co.jp/easylink/" & AreaList(3, i))
+            If tmpstr = "" Then Exit Sub
             tmpstr = Mid(tmpstr, InStr(tmpstr, "<!-- START@ Side Bar-->", vbTextCompare))
             tmpstr = Mid(tmpstr, 1, InStr(tmpstr, "<!-- END@ Side Bar-->", vbTextCompare))
             tmpstr = Mid(tmpstr, InStr(tmpstr, "alt=""地域を指定して絞り込む", vbTextCompare))

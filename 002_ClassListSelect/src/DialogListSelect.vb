@@ -42,6 +42,10 @@ Public Class DialogListSelect
         On Error Resume Next
 
         Dim i As Integer
+        Dim j As Integer
+        ' The grid has no ID column, so each facility keeps the ID it had in the list as loaded.
+        Dim OldList(,) As String = MyHotelList
+        Dim OldListLen As Integer = MyHotelListLen
 
         MyHotelListLen = grdSelectHotelList.Rows.Count
         ' ReDim Preserve can only change the last dimension, so the six-field width must stay as
@@ -54,6 +58,10 @@ Public Class DialogListSelect
             MyHotelList(2, i) = grdSelectHotelList(2, i).Value
             MyHotelList(3, i) = grdSelectHotelList(3, i).Value
             MyHotelList(4, i) = grdSelectHotelList(4, i).Value
+            MyHotelList(5, i) = ""
+            For j = 0 To OldListLen - 1
+                If OldList(0, j) = MyHotelList(0, i) Then MyHotelList(5, i) = OldList(5, j)
+            Next
         Next
 
         MySaveHotelData()
@@ -168,11 +176,9 @@ Public Class DialogListSelect
         HotelListLen = 0
         MyHotelListLen = 0
 
-        ' If the area file is missing, the function returns before loading favourites, so
-        ' MyHotelListLen stays 0.
-        If Dir(AreaFileName) = "" Then
-            Return 0
-        Else
+        ' Without the area file no prefectures or areas are loaded; favourites and facilities
+        ' still are.
+        If Dir(AreaFileName) <> "" Then
             Dim dumeySR As System.IO.StreamReader = New System.IO.StreamReader(PrefFileName, System.Text.Encoding.Default)
 
             Dim dumeyText As String
@@ -182,6 +188,7 @@ Public Class DialogListSelect
             Do Until dumeySR.EndOfStream
                 dumeyText = dumeySR.ReadLine()
                 tmpListData = dumeyText.Split(",")
+                ReDim Preserve tmpListData(2)
                 ReDim Preserve PrefList(2, PrefListLen)
                 PrefList(0, PrefListLen) = tmpListData(0)  '区分
                 PrefList(1, PrefListLen) = tmpListData(1)  '都道府県
@@ -197,6 +204,7 @@ Public Class DialogListSelect
             Do Until dumeySR.EndOfStream
                 dumeyText = dumeySR.ReadLine()
                 tmpListData = dumeyText.Split(vbTab)
+                ReDim Preserve tmpListData(3)
                 ReDim Preserve AreaList(4, AreaListLen)
                 AreaList(0, AreaListLen) = tmpListData(0)  '区分
                 AreaList(1, AreaListLen) = tmpListData(1)  '都道府県
@@ -272,8 +280,8 @@ Public Class DialogListSelect
             Next
 
             dumeySR.Close()
-            ' The return value is the number of hotel lines read, or 0 if the area or hotel file
-            ' is missing.
+            ' The return value is the number of hotel lines read, or 0 if the hotel file is
+            ' missing.
             Return HotelListLine.Length
         End If
 

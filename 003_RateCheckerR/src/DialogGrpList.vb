@@ -285,7 +285,8 @@ L1:
             End If
             ' Search covers only the 未振分け keywords, the tab that is added first at load.
             TabGrp.SelectedIndex = 0
-            Call SetGrpList("未振分け")
+            nGrpName = "未振分け"
+            Call SetGrpList(nGrpName)
 
             grdScan.Rows.Clear()
             For i = 0 To grdGrp.Rows.Count - 1

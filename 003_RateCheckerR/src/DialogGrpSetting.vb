@@ -13,6 +13,8 @@ Public Class DialogGrpSetting
         ' The list is written as Shift-JIS; loading reads it back with the system default
         ' encoding.
         FS = New StreamWriter(FileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        ' A file that cannot be written keeps the dialog open.
+        If FS Is Nothing Then Exit Sub
 
         For i As Integer = 0 To grdGrp.Rows.Count - 1
             GrpN = grdGrp.Item(1, i).Value '文字列比較 < > ' \ / ? : * " ｜
@@ -85,7 +87,7 @@ Public Class DialogGrpSetting
         Dim tmpV As String
         With grdGrp
             ' The last grid row is the new-entry row, so a row never moves down into it.
-            If .CurrentRow.Index > grdGrp.Rows.Count - 2 Then Exit Sub
+            If .CurrentRow.Index > grdGrp.Rows.Count - 3 Then Exit Sub
             Dim i As Integer = .CurrentRow.Index
 
             For j As Integer = 1 To .Columns.Count - 1

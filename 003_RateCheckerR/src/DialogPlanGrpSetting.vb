@@ -225,7 +225,7 @@ Public Class DialogPlanGrpSetting
         End If
 
         ' Editing a name or keyword fills in partial match when no type has been chosen yet.
-        If grdGrpType.CurrentRow.Index > 0 AndAlso (grdGrpType.CurrentCell.ColumnIndex = 0 Or grdGrpType.CurrentCell.ColumnIndex = 1) Then
+        If grdGrpType.CurrentRow.Index >= 0 AndAlso (grdGrpType.CurrentCell.ColumnIndex = 0 Or grdGrpType.CurrentCell.ColumnIndex = 1) Then
 
             If grdGrpType.Item(2, grdGrpType.CurrentRow.Index).Value = "" Then
                 grdGrpType.Item(2, grdGrpType.CurrentRow.Index).Value = "部分一致"
@@ -285,7 +285,8 @@ Public Class DialogPlanGrpSetting
 
         On Error Resume Next
 
-        If grdGrpType.CurrentRow.Index > grdGrpType.Rows.Count - 2 Then
+        ' The last row is the blank new-row placeholder, so the row above it stays.
+        If grdGrpType.CurrentRow.Index > grdGrpType.Rows.Count - 3 Then
             Exit Sub
         End If
 

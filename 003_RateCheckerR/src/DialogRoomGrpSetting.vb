@@ -199,8 +199,9 @@ Public Class DialogRoomGrpSetting
 		Dim i As Integer
 		Dim wRowIndex As Integer
 
-		' Rows.Count - 2 is the last real row; a row never swaps with the placeholder.
-		If grdGrpType.CurrentRow.Index > grdGrpType.Rows.Count - 2 Then
+		' Rows.Count - 1 is the placeholder and Rows.Count - 2 the last real row, which stays; a row
+		' never swaps with the placeholder.
+		If grdGrpType.CurrentRow.Index > grdGrpType.Rows.Count - 3 Then
 			Exit Sub
 		End If
 

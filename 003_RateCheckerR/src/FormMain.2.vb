@@ -198,7 +198,12 @@ Partial Public Class FormMain
         g.Dispose()
         fontRate.Dispose()
         fontRateS.Dispose()
+        fontRateDate.Dispose()
         GrayPen.Dispose()
+        SecondPen.Dispose()
+        DataPen.Dispose()
+        DataPenSmall.Dispose()
+        PlanPen.Dispose()
         Exit Sub
 ' A failing statement is skipped and drawing continues with the next one.
 ErrHandle:  '例外処理

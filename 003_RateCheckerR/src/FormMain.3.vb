@@ -104,6 +104,7 @@ Partial Public Class FormMain
         hlTmp(1) = tmpPlanGrp
         If My.Settings.NoPlanGrpDisp = True Then
             If hlTmp(1) = "" Then
+                objStreamReader.Close()
                 Return True
             End If
         End If
@@ -116,6 +117,7 @@ Partial Public Class FormMain
 
         If My.Settings.NoRoomGrpDisp = True Then
             If hlTmp(3) = "" Then
+                objStreamReader.Close()
                 Return True
             End If
         End If
@@ -141,9 +143,11 @@ Partial Public Class FormMain
         If chkNS.Enabled = True Then
             If chkNS.Checked = True Then
                 If cmbNS.Text = "禁煙" And InStr(hlTmp(3), "禁■") = 0 Then
+                    objStreamReader.Close()
                     Return True
                 End If
                 If cmbNS.Text = "喫煙" And InStr(hlTmp(3), "喫■") = 0 Then
+                    objStreamReader.Close()
                     Return True
                 End If
             End If
@@ -159,6 +163,7 @@ Partial Public Class FormMain
                         If CmbPlanGrp.Text & " ■朝食" <> hlTmp(1) Then
                             If CmbPlanGrp.Text & " ■夕食" <> hlTmp(1) Then
                                 If CmbPlanGrp.Text & " ■朝夕" <> hlTmp(1) Then
+                                    objStreamReader.Close()
                                     Return True
                                 End If
                             End If
@@ -168,6 +173,7 @@ Partial Public Class FormMain
 
                 If chkDispRoomGrp.Checked = True Then
                     If cmbRoomGrp.Text <> tmpRoomStr Then
+                        objStreamReader.Close()
                         Return True
                     End If
 
@@ -202,6 +208,7 @@ Partial Public Class FormMain
             UpFlg = False
             DwFlg = False
             ChgFlg = False
+            PlanArry = New String() {}
             ListStr = objStreamReader.ReadLine
             ' Text after the first "$" is the day's smoking flag. It is stored back after "$"
             ' in the cell.
@@ -248,7 +255,7 @@ Partial Public Class FormMain
 
                     ' Left-pads the text to 7 characters, for example "12,000" becomes "
                     ' 12,000".
-                    LineMaxRate = Mid("     ", 1, 7 - LineMaxRate.Length) & LineMaxRate
+                    LineMaxRate = Mid("     ", 1, Math.Max(7 - LineMaxRate.Length, 0)) & LineMaxRate
                     Select Case RoomStr
                         Case "○", "×", "－"
                             RoomStr = " " & RoomStr
@@ -307,8 +314,8 @@ Partial Public Class FormMain
             End If
 
 
-            ' Guarantees PlanArry(0) exists, so an empty first day line reads as "" and is
-            ' coloured as full.
+            ' Guarantees PlanArry(0) exists, so an empty day line reads as "" and is coloured as
+            ' full.
             ReDim Preserve PlanArry(4)
 
             ' Room mode colours only availability and ignores price changes.
@@ -363,5 +370,6 @@ Partial Public Class FormMain
         hlLen = hlLen + 1
         Return True
 ErrEnd:
+        If Not objStreamReader Is Nothing Then objStreamReader.Close()
     End Function
 End Class

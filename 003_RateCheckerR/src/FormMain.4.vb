@@ -37,6 +37,8 @@ Partial Public Class FormMain
 
         Dim srDb As IO.StreamReader
         srDb = New IO.StreamReader(FileName, System.Text.Encoding.Default)
+        ' A file that cannot be opened adds no row; the day loop below needs the reader.
+        If srDb Is Nothing Then Exit Sub
         Dim sChk As String
         Dim f_rflg As Boolean = False
         Dim f_xflg As Boolean = False
@@ -85,8 +87,8 @@ Partial Public Class FormMain
             If sTempPlanGrp = "未振分け" Then sTempPlanGrp = ""
             If sTempRoomGrp = "未振分け" Then sTempRoomGrp = ""
 
-            If sTempPlanGrp = "※非表示" Then Exit Sub
-            If sTempRoomGrp = "※非表示" Then Exit Sub
+            If sTempPlanGrp = "※非表示" Then srDb.Close() : Exit Sub
+            If sTempRoomGrp = "※非表示" Then srDb.Close() : Exit Sub
         End If
 
         RateArr(6) = FileName
@@ -97,13 +99,14 @@ Partial Public Class FormMain
         If My.Settings.NoGrpCheck = False Then '未グルーピング回避機能チェック
             sTempPlanGrp = ConvPlanGrp(RateArr(2)) 'プラングループ対応変換
             sTempRoomGrp = ConvRoomGrp(RateArr(4)) 'ルームグループ対応変換
-            If sTempPlanGrp = "※非表示" Then Exit Sub
-            If sTempRoomGrp = "※非表示" Then Exit Sub
+            If sTempPlanGrp = "※非表示" Then srDb.Close() : Exit Sub
+            If sTempRoomGrp = "※非表示" Then srDb.Close() : Exit Sub
         End If
 
         RateArr(1) = sTempPlanGrp
         If My.Settings.NoPlanGrpDisp = True Then '未グルーピング回避する
             If RateArr(1) = "" Then
+                srDb.Close()
                 Exit Sub
             End If
         End If
@@ -116,6 +119,7 @@ Partial Public Class FormMain
 
         If My.Settings.NoRoomGrpDisp = True Then '未グルーピング回避する
             If RateArr(3) = "" Then
+                srDb.Close()
                 Exit Sub
             End If
         End If
@@ -144,10 +148,12 @@ Partial Public Class FormMain
         ' nothing.
         If chkNS.Enabled And chkNS.Checked = True Then
             If cmbNS.Text = "禁煙" And InStr(RateArr(3), "禁■") = 0 Then
+                srDb.Close()
                 Exit Sub
             End If
 
             If cmbNS.Text = "喫煙" And InStr(RateArr(3), "喫■") = 0 Then
+                srDb.Close()
                 Exit Sub
             End If
         End If
@@ -174,11 +180,13 @@ Partial Public Class FormMain
                 ElseIf CmbPlanGrp.Text & " ■夕食" = RateArr(1) Then
                 ElseIf CmbPlanGrp.Text & " ■朝夕" = RateArr(1) Then
                 Else
+                    srDb.Close()
                     Exit Sub
                 End If
 
                 If chkDispRoomGrp.Checked = True Then
                     If cmbRoomGrp.Text <> sWork Then
+                        srDb.Close()
                         Exit Sub
                     End If
                 End If
@@ -192,25 +200,31 @@ Partial Public Class FormMain
                 Case "素泊"
                     If InStr(RateArr(1), "■朝食") = 0 Then
                         If InStr(RateArr(1), "■夕食") Then
+                            srDb.Close()
                             Exit Sub
                         ElseIf InStr(RateArr(1), "■朝夕") = 0 Then
                             'なし
                         Else
+                            srDb.Close()
                             Exit Sub
                         End If
                     Else
+                        srDb.Close()
                         Exit Sub
                     End If
                 Case "朝食"
                     If InStr(RateArr(1), "■朝食") = 0 Then
+                        srDb.Close()
                         Exit Sub
                     End If
                 Case "夕食"
                     If InStr(RateArr(1), "■夕食") = 0 Then
+                        srDb.Close()
                         Exit Sub
                     End If
                 Case "朝夕"
                     If InStr(RateArr(1), "■朝夕") = 0 Then
+                        srDb.Close()
                         Exit Sub
                     End If
             End Select
@@ -221,6 +235,7 @@ Partial Public Class FormMain
             f1 = False
             g1 = False
             bChk = False
+            sArrL2 = New String(-1) {}
             '文字列を入力
 
 
@@ -321,7 +336,7 @@ Partial Public Class FormMain
             End If
 
             ' This keeps sArrL2(0) readable for the colour checks below, even when the split gave
-            ' fewer parts or no line has been parsed yet. A missing element is Nothing, and
+            ' fewer parts or the day line was not parsed. A missing element is Nothing, and
             ' Nothing compares equal to "".
             ReDim Preserve sArrL2(4)
 

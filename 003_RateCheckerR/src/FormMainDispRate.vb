@@ -645,6 +645,8 @@ PAR_END:
 						tmpMealName = " ■朝食"
 					ElseIf InStr(tmpDateStr, "_mDN_") <> 0 Then 
 						tmpMealName = " ■夕食"
+					Else
+						tmpMealName = ""
 					End If
 					
 					Call AddRowRateData((RateCalDir & "\" & lblMonth.Text.Replace("/", "") & "\" & cmbPref.Text & "\" & tmpDateStr), tmpMealName)
