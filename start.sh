@@ -4,10 +4,10 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 bash setup.sh
-cp stubs/RateModule/bin/Debug/net48/RateModule.exe 003_RateCheckerR/src/bin/Debug/net48/
+cp stubs/RateModule/bin/Debug/net48/RateModule.exe RateCheckerR/bin/Debug/net48/
 # The stand-in of the travel site, reached through http_proxy; it stops with the program.
 port=${TRAVEL_SITE_PORT:-8087}
 mono stubs/TravelSite/bin/Debug/net48/TravelSite.exe "$port" &
 trap "kill $!" EXIT
-cd 003_RateCheckerR/src/bin/Debug/net48
+cd RateCheckerR/bin/Debug/net48
 LANG=ja_JP.SJIS MONO_IOMAP=all http_proxy="http://127.0.0.1:$port" mono RateCheckerR.exe
