@@ -39,7 +39,7 @@ Public Class DialogListAdd
 
     End Sub
 
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPref4.CheckedChanged
+    Private Sub chkPref4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkPref4.CheckedChanged
 
     End Sub
 

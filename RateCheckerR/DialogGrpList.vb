@@ -163,7 +163,7 @@ L1:
 
     End Sub
 
-    Private Sub TabPage0_Click_1(sender As Object, e As EventArgs) Handles TabGrp.Click
+    Private Sub TabGrp_Click(sender As Object, e As EventArgs) Handles TabGrp.Click
         On Error Resume Next
 
         ' Ends search mode first so that group picks made in grdScan are merged before the tab

@@ -32,7 +32,7 @@ Public Class DialogRoomGrpSetting
 	End Sub
 
 
-	Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdGrpType.CellContentClick
+	Private Sub grdGrpType_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdGrpType.CellContentClick
 
 	End Sub
 

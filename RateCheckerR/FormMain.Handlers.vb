@@ -3,19 +3,14 @@ Partial Public Class FormMain
 
 
     Private Sub Label3_Click(sender As System.Object, e As System.EventArgs) Handles Label3.Click
-        ' migrated   lblDispClose_Click
         GroupRateBox.Visible = False
-        ' migrated   lblDispClose_Click
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        ' migrated   btnRtCls_Click
         GroupRateBox.Visible = False
-        ' migrated   btnRtCls_Click
     End Sub
 
     Private Sub grdRate_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles grdRate.KeyUp
-        ' migrated   grdRate_KeyUp
         On Error Resume Next
         ' KeyUp fires after the grid has already moved its selection, so the redraw uses the new
         ' cell.
@@ -23,41 +18,31 @@ Partial Public Class FormMain
             ' Up and Down change the row, so the selected row is refreshed as well as the curve.
             Case Keys.Up, Keys.Down
                 DispRateCarve()
-                ' ChangeselectRow
                 ChangeselectRow()
-                ' ChangeselectRow
 
             Case Keys.Left, Keys.Right
                 ' Left and Right stay on the same row, so only the curve is redrawn.
                 DispRateCarve()
 
         End Select
-        ' migrated   grdRate_KeyUp
     End Sub
 
     ''' <summary>
     ''' The argument selects the page: 1 for the hotel, 2 for the plan, 3 for the room.
     ''' </summary>
     Private Sub LinkHotelName_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkHotelName.LinkClicked
-        ' migrated   LinkHotelName_LinkClicked
         WebHotelUrlAccess(1)
-        ' migrated   LinkHotelName_LinkClicked
     End Sub
 
     Private Sub LinkPlanName_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkPlanName.LinkClicked
-        ' migrated   LinkPlanName_LinkClicked
         WebHotelUrlAccess(2)
-        ' migrated   LinkPlanName_LinkClicked
     End Sub
 
     Private Sub LinkRoomName_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkRoomName.LinkClicked
-        ' migrated   LinkRoomName_LinkClicked
         WebHotelUrlAccess(3)
-        ' migrated   LinkRoomName_LinkClicked
     End Sub
 
-    Private Sub Label1_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblRateTitle.MouseMove, picRateTitle.MouseMove
-        ' migrated   picRateTitle_MouseMove
+    Private Sub picRateTitle_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblRateTitle.MouseMove, picRateTitle.MouseMove
         On Error Resume Next
         ' Mouse moves over the title only drag the box between MouseDown and MouseUp. Without this
         ' check, simply hovering would move it.
@@ -69,31 +54,25 @@ Partial Public Class FormMain
         GroupRateBox.Left = System.Windows.Forms.Cursor.Position.X - msX
 
         mvFlg = True
-        ' migrated   picRateTitle_MouseMove
     End Sub
 
     ''' <summary>
     ''' Releasing the button over the title ends the drag.
     ''' </summary>
-    Private Sub Label1_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblRateTitle.MouseUp, picRateTitle.MouseUp
-        ' migrated   picRateTitle_MouseUp
+    Private Sub picRateTitle_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblRateTitle.MouseUp, picRateTitle.MouseUp
         mFlg = False
-        ' migrated   picRateTitle_MouseUp
     End Sub
 
-    Private Sub Label1_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblRateTitle.MouseDown, picRateTitle.MouseDown
-        ' migrated   picRateTitle_MouseDown
+    Private Sub picRateTitle_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lblRateTitle.MouseDown, picRateTitle.MouseDown
         mFlg = True
         ' The offset from the box's corner to the cursor is kept so the box moves with the cursor
         ' instead of jumping its corner under it. For example, with the cursor at X 500 and Left
         ' 120, msX is 380, and moving the cursor to 530 puts Left at 150.
         msX = System.Windows.Forms.Cursor.Position.X - GroupRateBox.Left
         msY = System.Windows.Forms.Cursor.Position.Y - GroupRateBox.Top
-        ' migrated   picRateTitle_MouseDown
     End Sub
 
-    Private Sub radListRoom_Click(sender As System.Object, e As System.EventArgs) Handles radRoomMax.Click
-        ' migrated   radListRoom_Click
+    Private Sub radRoomMax_Click(sender As System.Object, e As System.EventArgs) Handles radRoomMax.Click
         On Error Resume Next
         ' Of the three layout handlers, only the room layout enables the NS controls.
         ColSetting(1)
@@ -102,27 +81,22 @@ Partial Public Class FormMain
         cmbNS.Enabled = True
 
         DispRateData()
-        ' migrated   radListRoom_Click
     End Sub
 
 
 
-    Private Sub radListRoom_Click2(sender As System.Object, e As System.EventArgs) Handles radPsnMax.Click
-        ' migrated   radListRoom_Click2
+    Private Sub radPsnMax_Click(sender As System.Object, e As System.EventArgs) Handles radPsnMax.Click
         On Error Resume Next
         ColSetting(2)
         SetPanel(False)
         DispRateData()
-        ' migrated   radListRoom_Click2
     End Sub
 
-    Private Sub radListRoom_Click3(sender As System.Object, e As System.EventArgs) Handles radHotelMax.Click
-        ' migrated   radListRoom_Click3
+    Private Sub radHotelMax_Click(sender As System.Object, e As System.EventArgs) Handles radHotelMax.Click
         On Error Resume Next
         ColSetting(3)
         SetPanel(False)
         DispRateData()
-        ' migrated   radListRoom_Click3
     End Sub
 
     ''' <summary>
@@ -130,7 +104,6 @@ Partial Public Class FormMain
     ''' "2" twin are always set together so both stay in step.
     ''' </summary>
     Private Sub ColSetting(ByVal md As Integer)
-        ' migrated   ColSetting
         On Error Resume Next
         Select Case md
             Case 0
@@ -229,13 +202,11 @@ Partial Public Class FormMain
                 colPsn2.Visible = False
 
         End Select
-        ' migrated   ColSetting
 
 
     End Sub
 
     Private Sub btnDispAllplan_Click(sender As System.Object, e As System.EventArgs) Handles btnDispAllplan.Click
-        ' migrated   btnDispAllplan_Click
         On Error Resume Next
         ' The max-mode options are disabled while all plans are shown, so their click handlers
         ' cannot switch layouts under this view.
@@ -251,11 +222,9 @@ Partial Public Class FormMain
 
         Call ColSetting(0)
         DispRateData()
-        ' migrated   btnDispAllplan_Click
     End Sub
 
     Private Sub btnMinDisp_Click(sender As System.Object, e As System.EventArgs) Handles btnMinDisp.Click
-        ' migrated   btnMinDisp_Click
         On Error Resume Next
         Call SetPanel(False)
         btnDispAllplan.Visible = True
@@ -281,12 +250,10 @@ Partial Public Class FormMain
                 Call ColSetting(2)
         End Select
         DispRateData()
-        ' migrated   btnMinDisp_Click
     End Sub
 
 
     Private Sub btnMaxDisp_Click(sender As System.Object, e As System.EventArgs) Handles btnMaxDisp.Click
-        ' migrated   btnMaxDisp_Click
         On Error Resume Next
         Call SetPanel(False)
         btnDispAllplan.Visible = True
@@ -307,23 +274,17 @@ Partial Public Class FormMain
                 Call ColSetting(2)
         End Select
         DispRateData()
-        ' migrated   btnMaxDisp_Click
     End Sub
     Private Sub chkPref_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkPref.CheckedChanged
-        ' migrated   chkPref_CheckedChanged
-        ' migrated   chkPref_CheckedChanged
     End Sub
     Private Sub chkArea_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkArea.CheckedChanged
-        ' migrated   chkArea_CheckedChanged
         '    'スキャンボタン点滅
         btnScan.BackColor = Label9.BackColor
         TimerBtn.Enabled = True
 
-        ' migrated   chkArea_CheckedChanged
     End Sub
 
     Private Sub cmbPref_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbPref.SelectedIndexChanged
-        ' migrated   cmbPref_SelectedIndexChanged
         On Error Resume Next
 
         ' The list is rebuilt from the start so areas from the previous prefecture do not remain.
@@ -344,20 +305,16 @@ Partial Public Class FormMain
         '    'スキャンボタン点滅
         btnScan.BackColor = Label9.BackColor
         TimerBtn.Enabled = True
-        ' migrated   cmbPref_SelectedIndexChanged
     End Sub
 
     Private Sub cmbArea_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbArea.SelectedIndexChanged
-        ' migrated   cmbArea_SelectedIndexChanged
         'スキャンボタン点滅
 
         btnScan.BackColor = Label9.BackColor
         TimerBtn.Enabled = True
-        ' migrated   cmbArea_SelectedIndexChanged
     End Sub
 
     Private Sub btnScan_Click(sender As System.Object, e As System.EventArgs) Handles btnScan.Click
-        ' migrated   btnScan_Click
         TimerBtn.Enabled = False
         ' The timer is stopped before the color is reset. Otherwise a pending tick could switch
         ' the button back to the highlight color.
@@ -365,40 +322,30 @@ Partial Public Class FormMain
         ' Reloading happens only here for filter changes, so blinking marks filters that are not
         ' yet applied.
         DispRateData()
-        ' migrated   btnScan_Click
     End Sub
 
     Private Sub TimerBtn_Tick(sender As System.Object, e As System.EventArgs) Handles TimerBtn.Tick
-        ' migrated   TimerBtn_Tick
         If btnScan.BackColor = SystemColors.ButtonFace Then
             btnScan.BackColor = Label9.BackColor
         Else
             btnScan.BackColor = SystemColors.ButtonFace
         End If
-        ' migrated   TimerBtn_Tick
     End Sub
 
     Private Sub grdRate_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdRate.CellContentClick
-        ' migrated   grdRate_CellContentClick
-        ' migrated   grdRate_CellContentClick
     End Sub
 
     Private Sub radRoomMax_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles radRoomMax.CheckedChanged
-        ' migrated   radRoomMax_CheckedChanged
     End Sub
 
     Private Sub TimerDownload_Tick(sender As System.Object, e As System.EventArgs) Handles TimerDownload.Tick
-        ' migrated   TimerDownload_Tick
         lblTimeStamp.Text = getTimeStamp()
-        ' migrated   TimerDownload_Tick
     End Sub
 
     Private Sub lblPrg0_Click(sender As System.Object, e As System.EventArgs) Handles lblPrg0.Click
-        ' migrated   lblPrg0_Click
     End Sub
 
     Private Sub FormMain_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
-        ' migrated   Form_Resize
         On Error Resume Next
         ' Below 1024 pixels wide, the progress panel is moved 200 pixels above the top edge, which
         ' hides it. Otherwise it sits at 26.
@@ -407,7 +354,6 @@ Partial Public Class FormMain
         Else
             pnlProgress.Top = 26
         End If
-        ' migrated   Form_Resize
 
     End Sub
 
