@@ -50,9 +50,7 @@ WebUnko:
         theElementCollection = BrowserName.Document.GetElementsByTagName("INPUT")
         For Each e In theElementCollection
             If e.name = TagName Then
-                Dim hoge As Object
-                hoge = e
-                hoge.SetAttribute("value", ValueName)
+                e.SetAttribute("value", ValueName)
                 output = 0
             End If
         Next
@@ -67,7 +65,6 @@ ErrorPassBC:
     ''' </summary>
     Function WEB_Radio_CheckLast(ByVal BrowserName As WebBrowser, ByVal TagName As String, ByVal IdName As String)
         On Error Resume Next
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim Output As Integer = -1
@@ -75,8 +72,7 @@ ErrorPassBC:
         For Each TagElement In ElementCollection
             If TagElement.Name = TagName Then
                 If TagElement.getAttribute("value") = IdName Then
-                    Element = TagElement
-                    Element.setAttribute("Checked", "true")
+                    TagElement.setAttribute("Checked", "true")
                     Output = 0
                 End If
             End If
@@ -124,7 +120,6 @@ ErrorPass:
     ''' empty are skipped, so an empty ValueName never matches.
     ''' </summary>
     Function WEB_Click(ByVal BrowserName As WebBrowser, ByVal TagKind1 As String, ByVal TagKind2 As String, ByVal ValueName As String, ByVal Mode As Byte, ByVal TagNo As Integer, ByVal WebNo As Integer) As Integer
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim getTagName As String
@@ -166,8 +161,7 @@ ErrorPass:
                     ' on the second, which is then clicked.
                     TagNo = TagNo - 1
                     If TagNo <= 1 Then
-                        Element = TagElement
-                        Element.InvokeMember("Click")
+                        TagElement.InvokeMember("Click")
                         Return 0
                     End If
                 End If
@@ -185,7 +179,6 @@ ErrorPass:
     ''' </summary>
     Function WEB_Click_Blank(ByVal BrowserName As WebBrowser, ByVal TagKind1 As String, ByVal TagKind2 As String, ByVal ValueName As String, ByVal Mode As Byte, ByVal TagNo As Integer, ByVal WebNo As Integer) As Integer
 
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim getTagName As String
@@ -222,8 +215,7 @@ ErrorPass:
                     Output = Output + 1
                     TagNo = TagNo - 1
                     If TagNo <= 1 Then
-                        Element = TagElement
-                        Element.InvokeMember("Click", "blank")
+                        TagElement.InvokeMember("Click", "blank")
                         Return 0
                     End If
                 End If
@@ -236,7 +228,6 @@ ErrorPass:
     End Function
     Function WEB_SetCheckBox(ByVal BrowserName As WebBrowser, ByVal TagName As String, ByVal CheckedFlg As Boolean, ByVal TagNo As Integer)
         On Error Resume Next
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim Output As Integer = -1
@@ -248,11 +239,10 @@ ErrorPass:
                 ' name.
                 TagNo = TagNo - 1
                 If TagNo <= 1 Then
-                    Element = TagElement
                     If CheckedFlg = True Then
-                        Element.setAttribute("Checked", "true")
+                        TagElement.setAttribute("Checked", "true")
                     Else
-                        Element.setAttribute("Checked", "")
+                        TagElement.setAttribute("Checked", "")
                     End If
                     Output = 0
                     Exit For
@@ -264,7 +254,6 @@ ErrorPass:
     End Function
     Function WEB_Radio_Check(ByVal BrowserName As WebBrowser, ByVal TagName As String, ByVal IdName As String)
         On Error Resume Next
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim Output As Integer = -1
@@ -272,8 +261,7 @@ ErrorPass:
         For Each TagElement In ElementCollection
             If TagElement.Name = TagName Then
                 If TagElement.getAttribute("value") = IdName Then
-                    Element = TagElement
-                    Element.setAttribute("Checked", "true")
+                    TagElement.setAttribute("Checked", "true")
                     Output = 0
                     Exit For
                 End If
@@ -287,15 +275,13 @@ ErrorPass:
     ''' </summary>
     Function WEB_List_Select(ByVal BrowserName As WebBrowser, ByVal ValName As String)
         On Error Resume Next
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim Output As Integer = -1
         ElementCollection = BrowserName.Document.GetElementsByTagName("OPTION")
         For Each TagElement In ElementCollection
             If TagElement.getAttribute("value") = ValName Then
-                Element = TagElement
-                Element.setAttribute("selected", "selected")
+                TagElement.setAttribute("selected", "selected")
                 Output = 0
                 Exit For
             End If
@@ -304,7 +290,6 @@ ErrorPass:
     End Function
     Function WEB_List_Select_Text(ByVal BrowserName As WebBrowser, ByVal ValName As String)
         On Error Resume Next
-        Dim Element As Object
         Dim ElementCollection As Object
         Dim TagElement As Object
         Dim Output As Integer = -1
@@ -312,8 +297,7 @@ ErrorPass:
         For Each TagElement In ElementCollection
             ' Matches the option's visible text exactly, not its value.
             If TagElement.innertext = ValName Then
-                Element = TagElement
-                Element.setAttribute("selected", "selected")
+                TagElement.setAttribute("selected", "selected")
                 Output = 0
                 Exit For
             End If
