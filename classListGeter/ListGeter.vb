@@ -29,8 +29,8 @@ Public Class ListGeter
     ''' <remarks></remarks>
     Function DownloadToFile(ByVal url As String, ByVal FileName As String) As Boolean
         Try
-            Dim 客 As Net.WebClient = New Net.WebClient()
-            客.DownloadFile(url, FileName)
+            Dim client As Net.WebClient = New Net.WebClient()
+            client.DownloadFile(url, FileName)
         Catch ex As Exception
             Return False
         End Try
@@ -116,7 +116,7 @@ Public Class ListGeter
         ' not visited; only the top-level rows are fetched.
         For i = 0 To AreaListLen - 1
 
-            tmpstr = DownloadToText("http://travel.rakuten.co.jp/easylink/" & AreaList(3, i))
+            tmpstr = DownloadToText(AreaTopURL & "/easylink/" & AreaList(3, i))
             If tmpstr = "" Then Exit Sub
             tmpstr = Mid(tmpstr, InStr(tmpstr, "<!-- START@ Side Bar-->", vbTextCompare))
             tmpstr = Mid(tmpstr, 1, InStr(tmpstr, "<!-- END@ Side Bar-->", vbTextCompare))
@@ -181,7 +181,7 @@ Public Class ListGeter
             ' An empty column 2 marks a prefecture row; only its sub-area rows are fetched.
             If AreaList(2, i) = "" Then Continue For
             If InStr(GetPrefList, AreaList(1, i), vbTextCompare) <> 0 Then
-                tmpstr = DownloadToText("http://travel.rakuten.co.jp/easylink/" & AreaList(3, i))
+                tmpstr = DownloadToText(AreaTopURL & "/easylink/" & AreaList(3, i))
 
                 ' Repeats for each result page until one has no 次の link.
                 Do
@@ -273,7 +273,7 @@ Public Class ListGeter
                         End If
                     Loop
                     If ContinueFlg Then
-                        tmpstr = DownloadToText("http://travel.rakuten.co.jp/easylink/" & preContinueURL)
+                        tmpstr = DownloadToText(AreaTopURL & "/easylink/" & preContinueURL)
                     Else
                         Exit Do
                     End If
