@@ -26,11 +26,11 @@ Partial Public Class FormMain
         Dim NowY As Integer
 
 
-        Dim MaxRate As Integer
-        Dim LsRow As Integer
         Dim MinRate As Integer
+        Dim MaxRate As Integer
+        Dim MaxDay As Integer
         Dim RowDay As Integer
-        Dim i As Integer
+        Dim RateRange As Integer
         Dim k As Integer
         Dim rc As Integer
         Dim fontRateS As Font
@@ -46,13 +46,13 @@ Partial Public Class FormMain
         CarveHeight = picRateCarve.Height - BaseY * 4
         ' The day axis is sized from the last row's day count, so rows must run from newest to
         ' oldest fetch. A larger count in an earlier row would index past DataArr.
-        MinRate = Val(grdRateCarve.Item(1, grdRateCarve.Rows.Count - 1).Value)
-        ReDim DataArr(grdRateCarve.Rows.Count - 1, MinRate)
+        MaxDay = Val(grdRateCarve.Item(1, grdRateCarve.Rows.Count - 1).Value)
+        ReDim DataArr(grdRateCarve.Rows.Count - 1, MaxDay)
 
         Dim DispRate As Integer
 
-        LsRow = -1
-        MaxRate = 999999
+        MaxRate = -1
+        MinRate = 999999
         Dim AvgSum As Integer
         Dim AvgCnt As Integer
 
@@ -60,17 +60,17 @@ Partial Public Class FormMain
             For rc = .Rows.Count - 1 To 0 Step -1
                 DispRate = Val(.Item(3, rc).Value.replace(",", ""))
                 RowDay = Val(.Item(1, rc).Value)
-                ' LsRow ends as the largest rate and MaxRate as the smallest nonzero rate. Zero
+                ' MaxRate ends as the largest rate and MinRate as the smallest nonzero rate. Zero
                 ' rates count toward neither the minimum nor the average.
-                If LsRow < DispRate Then
-                    LsRow = DispRate
+                If MaxRate < DispRate Then
+                    MaxRate = DispRate
                 End If
 
                 If DispRate <> 0 Then
                     AvgSum = AvgSum + DispRate
                     AvgCnt = AvgCnt + 1
-                    If MaxRate > DispRate Then
-                        MaxRate = DispRate
+                    If MinRate > DispRate Then
+                        MinRate = DispRate
                     End If
                 End If
 
@@ -88,11 +88,11 @@ Partial Public Class FormMain
         lblRateInfo3.Text = ""
         lblRateInfo4.Text = ""
         ' No nonzero rate was found, so the sentinel is reset and lblRateInfo2 stays blank.
-        If MaxRate = 999999 Then
-            MaxRate = 0
+        If MinRate = 999999 Then
+            MinRate = 0
         End If
-        If LsRow <> 0 Then lblRateInfo1.Text = Format(LsRow, "0,0")
-        If MaxRate <> 0 Then lblRateInfo2.Text = Format(MaxRate, "0,0")
+        If MaxRate <> 0 Then lblRateInfo1.Text = Format(MaxRate, "0,0")
+        If MinRate <> 0 Then lblRateInfo2.Text = Format(MinRate, "0,0")
         ' The average is taken per grid row, not per day of the axis.
         If AvgCnt <> 0 Then lblRateInfo3.Text = Format(AvgSum / AvgCnt, "0,0")
         ' The label gets the day text of the first row, searching from the oldest end, whose
@@ -108,18 +108,18 @@ Partial Public Class FormMain
         Next
 
         ' This is skipped when all nonzero rates are equal, since the range would be zero.
-        If LsRow <> MaxRate Then
+        If MaxRate <> MinRate Then
             ' The plot height is stretched by max/(max-min) so the rate range fills the box. For
             ' example, with Height 200, max 12000 and min 10000: CarveHeight = 200*6*0.65-48 =
-            ' 732, and i = 2000.
-            CarveHeight = picRateCarve.Height * (LsRow / (LsRow - MaxRate)) * 0.65 - (BaseY * 4)
+            ' 732, and RateRange = 2000.
+            CarveHeight = picRateCarve.Height * (MaxRate / (MaxRate - MinRate)) * 0.65 - (BaseY * 4)
         End If
         picRateCarve.Refresh()
         ' Drawing goes straight onto the control after Refresh clears it. It is not kept and
         ' vanishes on the next repaint.
         g = picRateCarve.CreateGraphics()
 
-        i = LsRow - MaxRate
+        RateRange = MaxRate - MinRate
         fontRateS = New Font("ＭＳ Ｐゴシック", 9)
         fontRate = New Font("ＭＳ Ｐゴシック", 7.5)
         fontRateDate = New Font("ＭＳ Ｐゴシック", 8)
@@ -132,40 +132,40 @@ Partial Public Class FormMain
 
 
         ' A grid line and rate label are drawn at every day with a nonzero rate.
-        For k = 0 To MinRate
-            If Val(DataArr(0, k)) = 0 Then
+        For k = 0 To MaxDay
+            If DataArr(0, k) = 0 Then
                 Continue For
             End If
-            ' y = CarveHeight - (rate - i) * CarveHeight / min, which puts the largest rate at y
+            ' y = CarveHeight - (rate - RateRange) * CarveHeight / min, which puts the largest rate at y
             ' 0. Using the numbers above, 10000 maps to 732 - 8000*0.0732 ≈ 146, plus BaseY.
-            NowY = CarveHeight - ((Val(DataArr(0, k)) - i) * (CarveHeight / (LsRow - i)))
+            NowY = CarveHeight - ((DataArr(0, k) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
             g.DrawLine(System.Drawing.Pens.LightGray, 0 + BaseY, NowY + BaseY, CarveWidth + BaseY, NowY + BaseY)
             g.DrawString(DataArr(0, k), fontRateDate, System.Drawing.Brushes.Black, CarveWidth + 20, NowY + BaseSide - 5)
         Next k
         ' A segment is drawn only when both day k and day k+1 have a nonzero rate.
-        For k = 0 To MinRate - 1
-            If Val(DataArr(0, k + 1)) = 0 Then
+        For k = 0 To MaxDay - 1
+            If DataArr(0, k + 1) = 0 Then
                 Continue For
             End If
-            StartY = CarveHeight - ((Val(DataArr(0, k)) - i) * (CarveHeight / (LsRow - i)))
-            EndY = CarveHeight - ((Val(DataArr(0, (k + 1))) - i) * (CarveHeight / (LsRow - i)))
-            ' Day 0 sits at the right edge and day MinRate at the left. With CarveWidth 300 and
-            ' MinRate 30, each day is 10 px. The 40 px kept right of CarveWidth holds the rate
+            StartY = CarveHeight - ((DataArr(0, k) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            EndY = CarveHeight - ((DataArr(0, (k + 1)) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            ' Day 0 sits at the right edge and day MaxDay at the left. With CarveWidth 300 and
+            ' MaxDay 30, each day is 10 px. The 40 px kept right of CarveWidth holds the rate
             ' labels drawn at CarveWidth + 20.
-            StartX = CarveWidth - (k * (CarveWidth / MinRate))
-            EndX = CarveWidth - ((k + 1) * (CarveWidth / MinRate))
-            If Val(DataArr(0, k)) <> 0 Then g.DrawLine(SecondPen, StartX + BaseY, StartY + BaseY, EndX + BaseY, EndY + BaseY)
+            StartX = CarveWidth - (k * (CarveWidth / MaxDay))
+            EndX = CarveWidth - ((k + 1) * (CarveWidth / MaxDay))
+            If DataArr(0, k) <> 0 Then g.DrawLine(SecondPen, StartX + BaseY, StartY + BaseY, EndX + BaseY, EndY + BaseY)
         Next k
 
-        For k = 0 To MinRate
-            If Val(DataArr(0, k)) = 0 Then
+        For k = 0 To MaxDay
+            If DataArr(0, k) = 0 Then
                 Continue For
             End If
-            StartY = CarveHeight - ((Val(DataArr(0, k)) - i) * (CarveHeight / (LsRow - i)))
-            EndY = CarveHeight - ((Val(DataArr(0, (k + 1))) - i) * (CarveHeight / (LsRow - i)))
-            StartX = CarveWidth - (k * (CarveWidth / MinRate))
-            EndX = CarveWidth - ((k + 1) * (CarveWidth / MinRate))
-            If k = MinRate - 1 Then
+            StartY = CarveHeight - ((DataArr(0, k) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            EndY = CarveHeight - ((DataArr(0, (k + 1)) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            StartX = CarveWidth - (k * (CarveWidth / MaxDay))
+            EndX = CarveWidth - ((k + 1) * (CarveWidth / MaxDay))
+            If k = MaxDay - 1 Then
                 g.DrawEllipse(DataPen, StartX + baseC, StartY + baseC + 1, 1, 2)
             ElseIf StartY = EndY Then
                 If k = 1 Then
@@ -177,7 +177,7 @@ Partial Public Class FormMain
                 g.DrawEllipse(DataPen, StartX + baseC, StartY + baseC + 1, 1, 2)
             End If
             ' When this day's point is lower than the older one, the label goes 16 px below it.
-            ' Otherwise it goes at the point. An unchanged rate gets no label except at MinRate -
+            ' Otherwise it goes at the point. An unchanged rate gets no label except at MaxDay -
             ' 1.
             If k = 0 Then
                 If StartY > EndY Then
@@ -189,7 +189,7 @@ Partial Public Class FormMain
                 g.DrawString(Format(k, "0") & "日前", fontRate, System.Drawing.Brushes.Black, StartX, StartY + 16)
             ElseIf StartY < EndY Then
                 g.DrawString(Format(k, "0") & "日前", fontRate, System.Drawing.Brushes.Black, StartX, StartY)
-            ElseIf k = MinRate - 1 Then
+            ElseIf k = MaxDay - 1 Then
                 g.DrawString(Format(k, "0") & "日前", fontRate, System.Drawing.Brushes.Black, StartX, StartY)
             End If
         Next k
@@ -229,11 +229,11 @@ ErrHandle:  '例外処理
         Dim EndY As Integer
 
 
-        Dim MaxRate As Integer
-        Dim LsRow As Integer
         Dim MinRate As Integer
+        Dim MaxRate As Integer
+        Dim MaxDay As Integer
         Dim RowDay As Integer
-        Dim i As Integer
+        Dim RateRange As Integer
         Dim y As Integer
         Dim z As Integer
         Dim rc As Integer
@@ -244,23 +244,23 @@ ErrHandle:  '例外処理
 
         CarveWidth = picRateCarve.Width - BaseSide * 2 - 40
         CarveHeight = picRateCarve.Height - BaseSide * 4
-        MinRate = Val(grdRateCarve.Item(1, grdRateCarve.Rows.Count - 1).Value)
-        ReDim DataArr(grdRateCarve.Rows.Count - 1, MinRate)
+        MaxDay = Val(grdRateCarve.Item(1, grdRateCarve.Rows.Count - 1).Value)
+        ReDim DataArr(grdRateCarve.Rows.Count - 1, MaxDay)
 
         Dim DispRate As Integer
 
-        LsRow = -1
-        MaxRate = 999999
+        MaxRate = -1
+        MinRate = 999999
 
         For rc = grdRateCarve.Rows.Count - 1 To 0 Step -1
             DispRate = Val(grdRateCarve.Item(3, rc).Value.replace(",", ""))
             RowDay = Val(grdRateCarve.Item(1, rc).Value)
-            If LsRow < DispRate Then
-                LsRow = DispRate
+            If MaxRate < DispRate Then
+                MaxRate = DispRate
             End If
 
-            If DispRate <> 0 And MaxRate > DispRate Then
-                MaxRate = DispRate
+            If DispRate <> 0 And MinRate > DispRate Then
+                MinRate = DispRate
             End If
 
             For z = RowDay To 0 Step -1
@@ -268,30 +268,30 @@ ErrHandle:  '例外処理
             Next z
         Next rc
 
-        If LsRow <> MaxRate Then
-            CarveHeight = (picRateCarve.Height * (LsRow / (LsRow - MaxRate))) * 0.6 - (BaseSide * 4)
+        If MaxRate <> MinRate Then
+            CarveHeight = (picRateCarve.Height * (MaxRate / (MaxRate - MinRate))) * 0.6 - (BaseSide * 4)
         End If
         picRateCarve.Refresh()
         g = picRateCarve.CreateGraphics()
 
-        i = LsRow - MaxRate
+        RateRange = MaxRate - MinRate
         fontRateS = New Font("ＭＳ Ｐゴシック", 9)
         fontRate = New Font("ＭＳ Ｐゴシック", 7)
         GrayPen = New Pen(Color.Gray, 2)
 
-        For y = 0 To MinRate - 1
-            If Val(DataArr(0, y + 1)) = 0 Then
+        For y = 0 To MaxDay - 1
+            If DataArr(0, y + 1) = 0 Then
                 Continue For
             End If
-            StartY = CarveHeight - ((Val(DataArr(0, y)) - i) * (CarveHeight / (LsRow - i)))
-            EndY = CarveHeight - ((Val(DataArr(0, (y + 1))) - i) * (CarveHeight / (LsRow - i)))
-            StartX = CarveWidth - (y * (CarveWidth / MinRate))
-            EndX = CarveWidth - ((y + 1) * (CarveWidth / MinRate))
+            StartY = CarveHeight - ((DataArr(0, y) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            EndY = CarveHeight - ((DataArr(0, (y + 1)) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            StartX = CarveWidth - (y * (CarveWidth / MaxDay))
+            EndX = CarveWidth - ((y + 1) * (CarveWidth / MaxDay))
             g.DrawLine(System.Drawing.Pens.Pink, StartX + BaseSide, StartY + BaseSide, EndX + BaseSide, EndY + BaseSide)
             ' Dots are placed at the first and last segment and at both ends of every change.
             If y = 0 Then
                 g.DrawEllipse(GrayPen, StartX + baseC, StartY + baseC, 2, 2)
-            ElseIf y = MinRate - 1 Then
+            ElseIf y = MaxDay - 1 Then
                 g.DrawEllipse(GrayPen, StartX + baseC, StartY + baseC, 2, 2)
             ElseIf StartY <> EndY Then
                 g.DrawEllipse(GrayPen, StartX + baseC, StartY + baseC, 2, 2)
@@ -299,18 +299,18 @@ ErrHandle:  '例外処理
             End If
         Next y
 
-        For z = 0 To MinRate - 1
-            If Val(DataArr(0, z + 1)) = 0 Then
+        For z = 0 To MaxDay - 1
+            If DataArr(0, z + 1) = 0 Then
                 Continue For
             End If
-            StartY = CarveHeight - ((Val(DataArr(0, z)) - i) * (CarveHeight / (LsRow - i)))
-            EndY = CarveHeight - ((Val(DataArr(0, (z + 1))) - i) * (CarveHeight / (LsRow - i)))
-            StartX = CarveWidth - (z * (CarveWidth / MinRate))
-            EndX = CarveWidth - ((z + 1) * (CarveWidth / MinRate))
+            StartY = CarveHeight - ((DataArr(0, z) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            EndY = CarveHeight - ((DataArr(0, (z + 1)) - RateRange) * (CarveHeight / (MaxRate - RateRange)))
+            StartX = CarveWidth - (z * (CarveWidth / MaxDay))
+            EndX = CarveWidth - ((z + 1) * (CarveWidth / MaxDay))
             If z = 0 Then
                 g.DrawString("当日", fontRate, System.Drawing.Brushes.Black, StartX + MojitraVal, StartY + MojitraValX - 3)
                 g.DrawString(DataArr(0, z), fontRateS, System.Drawing.Brushes.Black, StartX + MojitraVal, StartY + MojitraValX + 6)
-            ElseIf z = MinRate - 1 Then
+            ElseIf z = MaxDay - 1 Then
                 g.DrawString("～" & Format(z + 1, "0") & "日", fontRate, System.Drawing.Brushes.Black, EndX + MojitraVal, EndY + MojitraValX - 3)
                 g.DrawString(DataArr(0, (z + 1)), fontRateS, System.Drawing.Brushes.Black, EndX + MojitraVal, EndY + MojitraValX + 6)
             ElseIf StartY <> EndY Then

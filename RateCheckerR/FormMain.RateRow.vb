@@ -19,13 +19,13 @@ Partial Public Class FormMain
         Dim sChangeRate As String
         Dim sSpace As String = "      "
 
-        Dim f1 As Boolean
-        Dim g1 As Boolean
+        Dim UpFlg As Boolean
+        Dim DwFlg As Boolean
 
         Dim sTemp As String = "" '途中保存用
         Dim sTempArr() As String '途中保存用 作業用配列
         Dim PricePerson As String
-        Dim bChk As Boolean
+        Dim ChgFlg As Boolean
 
         Dim sTempPlanGrp As String
         Dim sTempRoomGrp As String
@@ -232,9 +232,9 @@ Partial Public Class FormMain
 
         Do Until srDb.EndOfStream = True
             sChangeRate = ""
-            f1 = False
-            g1 = False
-            bChk = False
+            UpFlg = False
+            DwFlg = False
+            ChgFlg = False
             sArrL2 = New String(-1) {}
             '文字列を入力
 
@@ -264,7 +264,7 @@ Partial Public Class FormMain
             If sChk <> "" And sChk <> "$" Then
                 ' The text before the first "#" is the current "rooms|price" pair, and each later
                 ' part is an earlier pair. For "2室|12,000#2室|10,000" the price rose from 10000 to
-                ' 12000, so f1 selects the up colour.
+                ' 12000, so UpFlg selects the up colour.
                 sTempArr = sChk.Split("#") '比較したい値
                 sArrL2 = sTempArr(0).Split("|")
                 ' A full or stopped day leaves the cell text empty and only sets its colour.
@@ -311,7 +311,7 @@ Partial Public Class FormMain
                                 sArrL1 = sTempArr(i).Split("|")
                                 '変化した場合カラーを設定
                                 If Val(sArrL2(1).Replace(",", "")) <> 0 AndAlso Val(sArrL1(1).Replace(",", "")) <> 0 AndAlso Val(sArrL2(1).Replace(",", "")) <> Val(sArrL1(1).Replace(",", "")) Then
-                                    bChk = True
+                                    ChgFlg = True
                                 End If
                                 If Val(sArrL1(1)) <> "0" Then
                                     sChangeRate = sArrL1(1)
@@ -322,14 +322,14 @@ Partial Public Class FormMain
                 End If
 
                 ' The cell is compared with the last non-zero earlier price. If it differs from
-                ' some earlier entry but equals the last one, neither f1 nor g1 is set and the
+                ' some earlier entry but equals the last one, neither UpFlg nor DwFlg is set and the
                 ' cell gets the change colour.
-                If bChk = True Then
+                If ChgFlg = True Then
                     '’最安値と比較した値以上ならば（i=0の場合は最初の部屋）最大、ただし値段が入っているこれ以外は白ののこり
                     If Val(sArrL2(1).Replace(",", "")) > Val(sChangeRate.Replace(",", "")) Then
-                        f1 = True
+                        UpFlg = True
                     ElseIf Val(sArrL2(1).Replace(",", "")) < Val(sChangeRate.Replace(",", "")) Then
-                        g1 = True
+                        DwFlg = True
                     End If
                 End If
 
@@ -349,11 +349,11 @@ Partial Public Class FormMain
                 End If
             Else
                 Select Case True
-                    Case f1 'up
+                    Case UpFlg 'up
                         RateColor(r) = lblUp.BackColor
-                    Case g1 'down
+                    Case DwFlg 'down
                         RateColor(r) = lblDown.BackColor
-                    Case bChk 'change
+                    Case ChgFlg 'change
                         RateColor(r) = lblChange.BackColor
 
                     Case Else

@@ -270,14 +270,14 @@ Partial Public Class FormMain
 		End If
 		pnlProgress.Visible = True
 		
-		If Val(TotalFileCnt) = 0 Then
+		If TotalFileCnt = 0 Then
 			lblPrg0.Top = 40
 			lblPrg0.Text = ""
 		Else
 			' Assigning to an Integer rounds the value. For example, 7 of 9 files gives 78% and
 			' Top 9.
-			RateTotal = Val(DoneNum) * 100 / Val(TotalFileCnt)
-			lblPrg0.Top = 40 - 40 * Val(DoneNum) / Val(TotalFileCnt)
+			RateTotal = DoneNum * 100 / TotalFileCnt
+			lblPrg0.Top = 40 - 40 * DoneNum / TotalFileCnt
 			If RateTotal < 35 Then
 				lblPB0.Text = Format(Int(RateTotal), "0") & "%"
 				lblPrg0.Text = ""
@@ -288,7 +288,7 @@ Partial Public Class FormMain
 		End If
 		
 		'1ファイル取得毎にカウントし、画面に表示
-		StampStr = Format(Val(DoneNum) * 100 / Val(TotalFileCnt), "0.0")
+		StampStr = Format(DoneNum * 100 / TotalFileCnt, "0.0")
 		StampStr = "データ取得中[" & StampStr & "%]"
 		
 		TimerDownload.Enabled = True
@@ -328,13 +328,13 @@ PAR_END:
 		
 		Dim tmpDirPath As String
 		Dim tmpFileName, tmpFileNameH As String
-		Dim tmpDateStr As String
+		Dim tmpRateFile As String
 		Dim RateData() As String
 		Dim RateDataH() As String
 		
 		Dim cntRow As Integer
 		Dim cntZ As Integer
-		Dim cntHotel As Integer
+		Dim cntRetry As Integer
 		
 		
 		' These buffers are reused for every row. Indexes 0–40 are overwritten on each pass, so no
@@ -396,25 +396,25 @@ PAR_END:
 		End If
 		
 		If chkDispPsn.Enabled = True AndAlso chkDispPsn.Checked = True Then
-			tmpDateStr = tmpDirPath & tmpFileNameH & "*" & tmpFileName & "*_Ps-_" & cmbPsn.Text & "_*.txm"
+			tmpRateFile = tmpDirPath & tmpFileNameH & "*" & tmpFileName & "*_Ps-_" & cmbPsn.Text & "_*.txm"
 		Else
-			tmpDateStr = tmpDirPath & tmpFileNameH & "*" & tmpFileName & "*.txm"
+			tmpRateFile = tmpDirPath & tmpFileNameH & "*" & tmpFileName & "*.txm"
 		End If
 		
-		tmpDateStr = Dir(tmpDateStr, FileAttribute.Normal)
-		Do While tmpDateStr <> ""
+		tmpRateFile = Dir(tmpRateFile, FileAttribute.Normal)
+		Do While tmpRateFile <> ""
 			' Files whose name contains ".ttt" are skipped.
-			If InStr(tmpDateStr, ".ttt") = 0 Then
-				cntHotel = 0
+			If InStr(tmpRateFile, ".ttt") = 0 Then
+				cntRetry = 0
 				' Up to four attempts, 300 ms apart, until AddRowMaxRateData returns True. After
 				' the fourth failure the file is skipped.
 				Do 
-					If AddRowMaxRateData((tmpDirPath & tmpDateStr), "") = True Then Exit Do
+					If AddRowMaxRateData((tmpDirPath & tmpRateFile), "") = True Then Exit Do
 					Threading.Thread.Sleep(300)
-					cntHotel = cntHotel + 1
-				Loop While cntHotel <= 3
+					cntRetry = cntRetry + 1
+				Loop While cntRetry <= 3
 			End If
-			tmpDateStr = Dir()
+			tmpRateFile = Dir()
 		Loop 
 		
 		' The row count comes from hlLen after all matching files have been read.
@@ -481,12 +481,12 @@ PAR_END:
 		
 		Dim tmpDirPath As String
 		Dim tmpHotelName, tmpPsn, tmpRoomGrp, tmpPlanGrp, tmpMeal, tmpMealName As String
-		Dim tmpDateStr As String
+		Dim tmpRateFile As String
 		Dim tmpRateData() As String
 		Dim tmpHotel As String
 		Dim tmpNoDispPref As String
 		Dim tmpNoDispArea As String
-		Dim tmpArea As String
+		Dim tmpHotelCd As String
 		
 		Dim cntHotel, cntRate As Integer
 		Dim cntZ As Integer
@@ -626,32 +626,32 @@ PAR_END:
 				' code. For example, "c1234_*_Ps-_2_*_mBF_*.txt".
 				tmpDirPath = RateCalDir & "\" & lblMonth.Text.Replace("/", "") & "\" & cmbPref.Text & "\c" & HotelList(0, cntHotel) & "_" & tmpPsn & tmpMeal & tmpPlanGrp & "*.txt"
 				
-				tmpDateStr = Dir(tmpDirPath, FileAttribute.Normal)
+				tmpRateFile = Dir(tmpDirPath, FileAttribute.Normal)
 				
-				Do While tmpDateStr <> ""
+				Do While tmpRateFile <> ""
 					
 					' This takes the text between the leading "c" and the first "_". For example,
 					' "c1234_…" gives "1234", which is compared with the HotelList(0) codes.
-					tmpArea = Mid(tmpDateStr, 2, InStr(tmpDateStr, "_") - 2)
+					tmpHotelCd = Mid(tmpRateFile, 2, InStr(tmpRateFile, "_") - 2)
 					
-					If chkPref.Checked = True And InStr(tmpNoDispPref, "," & tmpArea & ",") <> 0 Then GoTo RATE_CONT
-					If chkArea.Checked = True And InStr(tmpNoDispArea, "," & tmpArea & ",") <> 0 Then GoTo RATE_CONT
+					If chkPref.Checked = True And InStr(tmpNoDispPref, "," & tmpHotelCd & ",") <> 0 Then GoTo RATE_CONT
+					If chkArea.Checked = True And InStr(tmpNoDispArea, "," & tmpHotelCd & ",") <> 0 Then GoTo RATE_CONT
 					
-					If InStr(tmpDateStr, "_mRC_") <> 0 Then
+					If InStr(tmpRateFile, "_mRC_") <> 0 Then
 						tmpMealName = " ■素泊"
-					ElseIf InStr(tmpDateStr, "_mBF_mDN_") <> 0 Then 
+					ElseIf InStr(tmpRateFile, "_mBF_mDN_") <> 0 Then 
 						tmpMealName = " ■朝夕"
-					ElseIf InStr(tmpDateStr, "_mBF_") <> 0 Then 
+					ElseIf InStr(tmpRateFile, "_mBF_") <> 0 Then 
 						tmpMealName = " ■朝食"
-					ElseIf InStr(tmpDateStr, "_mDN_") <> 0 Then 
+					ElseIf InStr(tmpRateFile, "_mDN_") <> 0 Then 
 						tmpMealName = " ■夕食"
 					Else
 						tmpMealName = ""
 					End If
 					
-					Call AddRowRateData((RateCalDir & "\" & lblMonth.Text.Replace("/", "") & "\" & cmbPref.Text & "\" & tmpDateStr), tmpMealName)
+					Call AddRowRateData((RateCalDir & "\" & lblMonth.Text.Replace("/", "") & "\" & cmbPref.Text & "\" & tmpRateFile), tmpMealName)
 RATE_CONT: 
-					tmpDateStr = Dir()
+					tmpRateFile = Dir()
 				Loop 
 			End If
 			
