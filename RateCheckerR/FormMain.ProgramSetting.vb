@@ -619,8 +619,7 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub WebHotelUrlAccess(ByVal Md As Integer)
         On Error Resume Next
-        Dim Url As New System.Net.WebClient()
-        Dim saveWork1 As String = grdRate(0, grdRate.CurrentCell.RowIndex).Value
+        Dim HotelName As String = grdRate(0, grdRate.CurrentCell.RowIndex).Value
 
         AccessPsn = grdRate(5, grdRate.CurrentCell.RowIndex).Value
         ' The person column holds a count followed by 人, for example "2人". Only the number "2" is
@@ -631,8 +630,8 @@ Partial Public Class FormMain
         ' the double-clicked row.
         AccessPlanId = LinkPlanCode
         AccessRoomId = LinkRoomCode
-        Dim RackWork As String = "<a href=" & Chr(34) & "http://hb.afl.rakuten.co.jp/hgc/YOUR_AFFILIATE_ID/?pc=http%3a%2f%2ftravel.rakuten.co.jp%2fHOTEL%2f" & AccessHotelId & "%2f" & AccessHotelId & ".html%3fscid%3daf_link_txt&amp;m=http%3a%2f%2fm.travel.rakuten.co.jp%2fportal%2fi%2fm_afy.ra%3fuid%3dNULLGWDOCOMO%26nurl%3dtravel.rakuten.co.jp%252Fh%252F126" & Chr(34) & " >" _
-        & saveWork1 & "</a>"
+        Dim LinkTag As String = "<a href=" & Chr(34) & "http://hb.afl.rakuten.co.jp/hgc/YOUR_AFFILIATE_ID/?pc=http%3a%2f%2ftravel.rakuten.co.jp%2fHOTEL%2f" & AccessHotelId & "%2f" & AccessHotelId & ".html%3fscid%3daf_link_txt&amp;m=http%3a%2f%2fm.travel.rakuten.co.jp%2fportal%2fi%2fm_afy.ra%3fuid%3dNULLGWDOCOMO%26nurl%3dtravel.rakuten.co.jp%252Fh%252F126" & Chr(34) & " >" _
+        & HotelName & "</a>"
 
         ' Navigating to about:blank is meant to give the control a document to open and write
         ' into.
@@ -640,7 +639,7 @@ Partial Public Class FormMain
             WebAccess.Navigate("about:blank")
         End If
         WebAccess.Document.OpenNew(True)
-        WebAccess.Document.Write(RackWork)
+        WebAccess.Document.Write(LinkTag)
         ' AccessMode must be set before the click, because the DocumentCompleted handler it
         ' triggers reads this value.
         AccessMode = Md
@@ -651,36 +650,36 @@ Partial Public Class FormMain
     Private Sub WebAccess_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebAccess.DocumentCompleted
         On Error Resume Next
 
-        Dim RackWork As String
+        Dim LinkTag As String
 
         ' Every branch sets AccessMode back to 0 before clicking. The completion fired by the
         ' second page then matches no case and stops the chain.
         Select Case AccessMode
             Case 1
-                RackWork = "<a href=" & Chr(34) & "http://travel.rakuten.co.jp/HOTEL/" & AccessHotelId & "/" & AccessHotelId & ".html" & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & AccessHotelId & "</a>"
+                LinkTag = "<a href=" & Chr(34) & "http://travel.rakuten.co.jp/HOTEL/" & AccessHotelId & "/" & AccessHotelId & ".html" & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & AccessHotelId & "</a>"
 
                 WebAccess.Document.OpenNew(True)
-                WebAccess.Document.Write(RackWork)
+                WebAccess.Document.Write(LinkTag)
                 AccessMode = 0
 
                 Call WEB_Click(Me.WebAccess, "A", "Href", "travel.rakuten.co.jp", 1, 1, 0)
 
             Case 2
-                RackWork = "<a href=" & Chr(34) & "http://web.travel.rakuten.co.jp/PLAN/" & AccessHotelId & "/" & AccessPlanId & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & AccessHotelId & "</a>"
+                LinkTag = "<a href=" & Chr(34) & "http://web.travel.rakuten.co.jp/PLAN/" & AccessHotelId & "/" & AccessPlanId & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & AccessHotelId & "</a>"
 
                 WebAccess.Document.OpenNew(True)
-                WebAccess.Document.Write(RackWork)
+                WebAccess.Document.Write(LinkTag)
                 AccessMode = 0
 
                 Call WEB_Click(Me.WebAccess, "A", "Href", "web.travel.rakuten.co.jp", 1, 1, 0)
             Case 3
                 ' Slashes are removed from the month label and 01 is appended, so the booking date
                 ' is the first day of the displayed month.
-                RackWork = "<a href=" & Chr(34) & "http://hotel.travel.rakuten.co.jp/hotelinfo/plan/?f_no=" & AccessHotelId & "&f_flg=PLAN&f_heya_su=1&f_camp_id=" & AccessPlanId _
+                LinkTag = "<a href=" & Chr(34) & "http://hotel.travel.rakuten.co.jp/hotelinfo/plan/?f_no=" & AccessHotelId & "&f_flg=PLAN&f_heya_su=1&f_camp_id=" & AccessPlanId _
                             & "&f_syu=" & AccessRoomId & "&f_hizuke=" & lblMonth.Text.Replace("/", "") & "01&f_otona_su=" & AccessPsn & "&f_thick=1" & Chr(34) & " target=" & Chr(34) & "_blank" & Chr(34) & ">" & AccessHotelId & "</a>"
 
                 WebAccess.Document.OpenNew(True)
-                WebAccess.Document.Write(RackWork)
+                WebAccess.Document.Write(LinkTag)
                 AccessMode = 0
 
                 Call WEB_Click(Me.WebAccess, "A", "Href", "hotel.travel.rakuten.co.jp/hotelinfo", 1, 1, 0)
