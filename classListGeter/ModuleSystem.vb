@@ -17,8 +17,6 @@ Partial Module ModuleSystem
     Public AreaListFile As String
 
     '登録施設一覧
-    Public HotelListLen As Integer
-    Public HotelList(,) As String
     ''' <summary>
     ''' 施設一覧
     ''' 0-楽天施設ID
@@ -27,8 +25,8 @@ Partial Module ModuleSystem
     ''' 3-楽天地域ID
     ''' 4-楽天地域コード
     ''' </summary>
-    Public AreaListLen As Integer
-    Public AreaList(,) As String
+    Public HotelListLen As Integer
+    Public HotelList(,) As String
     ''' <summary>
     ''' 地域一覧
     ''' 0-ID
@@ -36,14 +34,16 @@ Partial Module ModuleSystem
     ''' 2-親地域名称（無い場合空白）
     ''' 3-楽天地域コード
     ''' </summary>
-    Public PrefListLen As Integer
-    Public PrefList(,) As String
+    Public AreaListLen As Integer
+    Public AreaList(,) As String
     ''' <summary>
     ''' 都道府県一覧
     ''' 0-地域名称
     ''' 1-親地域名称
     ''' 2-楽天地域コード
     ''' </summary>
+    Public PrefListLen As Integer
+    Public PrefList(,) As String
     Public AreaTopURL As String = "http://travel.rakuten.co.jp"
 
     Public OutHotelListFile As String
