@@ -19,7 +19,7 @@ Module mod_WebAccess
     Function WebWait(ByVal WebNo As Integer) As Boolean
         On Error Resume Next
         Dim i As Integer = 0
-WebUnko:
+WebWaitLoop:
         If WebCompletedFlg = True Then
             WebCompletedFlg = False
             Return True
@@ -28,7 +28,7 @@ WebUnko:
         ' Pumps the message queue so browser events can still run while this thread sleeps.
         System.Windows.Forms.Application.DoEvents()
         i = i + 1
-        If i <= 1200 Then GoTo WebUnko
+        If i <= 1200 Then GoTo WebWaitLoop
         Threading.Thread.Sleep(200)
         System.Windows.Forms.Application.DoEvents()
         WebCompletedFlg = False
